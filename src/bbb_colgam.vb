@@ -67,7 +67,7 @@ Public Class bbb_colgam
         NUM4.Value = UserYY
 
         ' ## 透過ファイル設定
-        TransFlname = My.Application.Info.DirectoryPath & "\trans7.png"
+        TransFlname = IO.Path.Combine(My.Application.Info.DirectoryPath, "trans7.png")
 
         Gamen_Set()
         SubGamen_Set()

@@ -22,7 +22,7 @@ Public Class bin_gamf
         ' bbinmain keep them, though DataSet may not have run.
         On Error GoTo L0
         Dim po As Long
-        po = MsgBox(Message:="設定を登録しますか？", Buttons:=MsgBoxStyle.Information Or MsgBoxStyle.YesNo, _
+        po = MsgBox(Prompt:="設定を登録しますか？", Buttons:=MsgBoxStyle.Information Or MsgBoxStyle.YesNo, _
                     Title:="確認")
         If po = vbNo Then Exit Sub
 
@@ -58,7 +58,7 @@ Public Class bin_gamf
         ' Showing file names requires stop confirmation, so StpChk is forced on and the user is
         ' told. This dialog never turns it back off.
         If bbinmain.FlNameHyo >= 1 And bbinmain.StpChk = False Then
-            po = MsgBox(Message:="画像抽選でファイル名表示の時は" & Chr(13) & Chr(10) & _
+            po = MsgBox(Prompt:="画像抽選でファイル名表示の時は" & Chr(13) & Chr(10) & _
                         "停止確認は「する」に設定されます。", Buttons:=MsgBoxStyle.Exclamation, _
                         Title:="制限")
             bbinmain.StpChk = True
@@ -66,14 +66,14 @@ Public Class bin_gamf
 
         bbinmain.DataSet()
 
-        po = MsgBox(Message:="登録しました！", Buttons:=MsgBoxStyle.Exclamation, Title:="画像フォルダの設定")
+        po = MsgBox(Prompt:="登録しました！", Buttons:=MsgBoxStyle.Exclamation, Title:="画像フォルダの設定")
         Me.Close()
 
 
         Exit Sub
 
 L0:
-        po = MsgBox(Message:="登録時エラー！ " & Chr(13) & Chr(10) & Err.Description, Buttons:=MsgBoxStyle.Exclamation, _
+        po = MsgBox(Prompt:="登録時エラー！ " & Chr(13) & Chr(10) & Err.Description, Buttons:=MsgBoxStyle.Exclamation, _
                     Title:="画像フォルダの設定")
 
     End Sub

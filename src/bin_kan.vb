@@ -34,9 +34,9 @@ Public Class bin_kan
         ' These files in the install folder replace the designer images, and a missing file
         ' stops the load here. Image.FromFile keeps each file locked while the image is in
         ' use.
-        PIC1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\go.ico")
-        PIC2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\stop.ico")
-        PIC3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\next.ico")
+        PIC1.Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "go.ico"))
+        PIC2.Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "stop.ico"))
+        PIC3.Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "next.ico"))
         ' NumericUpDown throws when given a value outside its range, so StpTime must be 1-99
         ' and HyoFlz 1-20.
         NUN1.Value = StpTime     '時間

@@ -110,7 +110,7 @@ Public Class bmenu
 
 
             '■画面設定
-            BackGamName = My.Application.Info.DirectoryPath + "\EVSTX.bmp"
+            BackGamName = Path.Combine(My.Application.Info.DirectoryPath, "EVSTX.bmp")
             Me.BackgroundImageLayout = ImageLayout.Stretch
             ' Image.FromFile throws when EVSTX.bmp is missing. The error is reported under the
             ' previous step name, because ErMsg is not updated before this line.

@@ -1,0 +1,3 @@
+Public Class bbb_upfrm
+    Inherits System.Windows.Forms.Form
+End Class

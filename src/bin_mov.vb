@@ -1,0 +1,3 @@
+Public Class bin_mov
+    Inherits System.Windows.Forms.Form
+End Class

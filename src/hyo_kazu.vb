@@ -1,0 +1,3 @@
+Public Class hyo_kazu
+    Inherits System.Windows.Forms.Form
+End Class

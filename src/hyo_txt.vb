@@ -1,0 +1,3 @@
+Public Class hyo_txt
+    Inherits System.Windows.Forms.Form
+End Class

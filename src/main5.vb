@@ -1,0 +1,3 @@
+Public Class main5
+    Inherits System.Windows.Forms.Form
+End Class

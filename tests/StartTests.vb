@@ -1,0 +1,58 @@
+Imports BBINGO7
+
+''' <summary>The program's start (A_start/bmenu) and its positional settings file.</summary>
+Public Class StartTests
+
+    <Fact>
+    Public Sub FirstStartWritesDefaultsAndShowsTrialMenu()
+        File.Delete(Path.Combine(AppDir, "BINDAT.TXT"))
+        Ui.Answering()
+        Dim menu As New bmenu()
+        menu.Show()
+        Ui.Pump()
+        Try
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("環境設定ファイルが見つかりません"))
+            Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("LOAD ERR"))
+            Assert.True(File.Exists(Path.Combine(AppDir, "BINDAT.TXT")))
+            Assert.NotNull(menu.BackgroundImage)
+            Assert.True(TestVer)
+            Assert.True(menu.LB6.Visible)
+            Assert.Equal(2, TyuSyu)
+        Finally
+            menu.Close()
+        End Try
+        ' A second start reads the saved settings without recreating them.
+        Ui.Answering()
+        Dim again As New bmenu()
+        again.Show()
+        Ui.Pump()
+        again.Close()
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("環境設定ファイルが見つかりません"))
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("LOAD ERR"))
+    End Sub
+
+    <Fact>
+    Public Sub SettingsRoundTripAndShortFileFallsBack()
+        Ui.Answering()
+        KanKyouInit()
+        TyuSyu = 1
+        K_TB2 = 500
+        HyoInt = 7
+        DataSet()
+        TyuSyu = 4
+        K_TB2 = 9999
+        HyoInt = 1
+        DataRead()
+        Assert.Equal(1, TyuSyu)
+        Assert.Equal(500, K_TB2)
+        Assert.Equal(7, HyoInt)
+        Assert.Equal("888", CCSTG)
+        ' A file cut short: DataRead reports it and falls back to the defaults.
+        Dim bindat = Path.Combine(AppDir, "BINDAT.TXT")
+        File.WriteAllLines(bindat, File.ReadAllLines(bindat).Take(20))
+        DataRead()
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("データが不正です"))
+        Assert.Equal(2, TyuSyu)
+        Assert.Equal(9999, K_TB2)
+    End Sub
+End Class

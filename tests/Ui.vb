@@ -1,0 +1,49 @@
+Imports System.Reflection
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helper: answers the message boxes that the program opens during a test (Mono's MsgBox is a
+''' modal form, run on the test's own thread), keeping their texts, and pumps the form messages.
+''' </summary>
+Public Module Ui
+    Public ReadOnly Messages As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+    Private WithEvents Poll As Timer
+
+    ''' <summary>Starts answering message boxes with the given button, clearing the kept texts.</summary>
+    Public Sub Answering(Optional result As DialogResult = DialogResult.OK)
+        Messages.Clear()
+        Answer = result
+        If Poll Is Nothing Then
+            Poll = New Timer With {.Interval = 50}
+        End If
+        Poll.Start()
+    End Sub
+
+    Private Sub Poll_Tick(sender As Object, e As EventArgs) Handles Poll.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(f.Text & ": " & CStr(text?.GetValue(f)))
+                f.DialogResult = Answer
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs the form message loop for the given time.</summary>
+    Public Sub Pump(Optional ms As Integer = 200)
+        Dim until = Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Now < until
+    End Sub
+
+    ''' <summary>The program's folder, where it keeps its settings and records.</summary>
+    Public Function AppDir() As String
+        Return BBINGO7.My.Application.Info.DirectoryPath
+    End Function
+End Module
