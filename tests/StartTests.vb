@@ -6,21 +6,30 @@ Public Class StartTests
     <Fact>
     Public Sub FirstStartWritesDefaultsAndShowsTrialMenu()
         File.Delete(Path.Combine(AppDir, "BINDAT.TXT"))
-        Ui.Answering()
-        Dim menu As New bmenu()
-        menu.Show()
-        Ui.Pump()
-        Try
-            Assert.Contains(Ui.Messages, Function(m) m.Contains("環境設定ファイルが見つかりません"))
-            Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("LOAD ERR"))
-            Assert.True(File.Exists(Path.Combine(AppDir, "BINDAT.TXT")))
-            Assert.NotNull(menu.BackgroundImage)
-            Assert.True(TestVer)
-            Assert.True(menu.LB6.Visible)
-            Assert.Equal(2, TyuSyu)
-        Finally
-            menu.Close()
-        End Try
+        Dim menu As bmenu = Nothing
+        Dim trialShown, backgroundShown As Boolean
+        ' A_start.Main shows the menu modally: a timer looks at it and closes it.
+        Using closer As New Timer With {.Interval = 300}
+            AddHandler closer.Tick, Sub()
+                                        menu = Application.OpenForms.OfType(Of bmenu).FirstOrDefault()
+                                        If menu IsNot Nothing AndAlso menu.Visible Then
+                                            closer.Stop()
+                                            trialShown = menu.LB6.Visible
+                                            backgroundShown = menu.BackgroundImage IsNot Nothing
+                                            menu.Close()
+                                        End If
+                                    End Sub
+            Ui.Answering()
+            closer.Start()
+            A_start.Main()
+        End Using
+        Assert.True(trialShown)
+        Assert.True(backgroundShown)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("環境設定ファイルが見つかりません"))
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("LOAD ERR"))
+        Assert.True(File.Exists(Path.Combine(AppDir, "BINDAT.TXT")))
+        Assert.True(TestVer)
+        Assert.Equal(2, TyuSyu)
         ' A second start reads the saved settings without recreating them.
         Ui.Answering()
         Dim again As New bmenu()
