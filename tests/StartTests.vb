@@ -8,19 +8,21 @@ Public Class StartTests
         File.Delete(Path.Combine(AppDir, "BINDAT.TXT"))
         Dim menu As bmenu = Nothing
         Dim trialShown, backgroundShown As Boolean
-        ' A_start.Main shows the menu modally: a timer looks at it and closes it.
-        Using closer As New Timer With {.Interval = 300}
-            AddHandler closer.Tick, Sub()
+        ' A_start.Main shows the menu modally. Its first-start messages open inside its Load, so a
+        ' timer finds it there and closes it once it has been shown.
+        Using finder As New Timer With {.Interval = 10}
+            AddHandler finder.Tick, Sub()
                                         menu = Application.OpenForms.OfType(Of bmenu).FirstOrDefault()
-                                        If menu IsNot Nothing AndAlso menu.Visible Then
-                                            closer.Stop()
-                                            trialShown = menu.LB6.Visible
-                                            backgroundShown = menu.BackgroundImage IsNot Nothing
-                                            menu.Close()
-                                        End If
+                                        If menu Is Nothing Then Exit Sub
+                                        finder.Stop()
+                                        AddHandler menu.Shown, Sub()
+                                                                   trialShown = menu.LB6.Visible
+                                                                   backgroundShown = menu.BackgroundImage IsNot Nothing
+                                                                   menu.BeginInvoke(New MethodInvoker(AddressOf menu.Close))
+                                                               End Sub
                                     End Sub
             Ui.Answering()
-            closer.Start()
+            finder.Start()
             A_start.Main()
         End Using
         Assert.True(trialShown)
