@@ -880,7 +880,7 @@ E1:
         IcnUse = True
         HyoFlz = 3
         StartST = "次は"
-        Gdir = My.Application.Info.DirectoryPath & "\gam"
+        Gdir = IO.Path.Combine(My.Application.Info.DirectoryPath, "gam")
         GamSize = 75
         RcsvFl = My.Application.Info.DirectoryPath & "\sample.csv"
         RcsvRetu = 2

@@ -225,7 +225,7 @@ DATAPUT_Error:
                             Exit Do
                         End If
                         TNM = TNM + 1
-                        Gname(TNM) = GAM & fname
+                        Gname(TNM) = IO.Path.Combine(Gdir, fname)
                         Gnamehyo(TNM) = FileNameGet(Gname(TNM))
                     End If
                 End If

@@ -75,6 +75,6 @@ erto:
     End Sub
 
     Private Sub Guty_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
-        Call GAMEN_SET_BK()
+        BeginInvoke(New MethodInvoker(AddressOf GAMEN_SET_BK))
     End Sub
 End Class

@@ -83,10 +83,10 @@ erto:
                               "画像数:" & K_TD2, MsgBoxStyle.Critical, "設定の誤り")
 
             G_Uty_end = 3                                                    '中断
-            Me.Close()
+            BeginInvoke(New MethodInvoker(AddressOf Close))
             Exit Sub
         End If
-        Call GAMEN_SET()
+        BeginInvoke(New MethodInvoker(AddressOf GAMEN_SET))
     End Sub
 
     Private Sub CmdBrk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdBrk.Click

@@ -824,6 +824,7 @@ FPNNX113:
                 DouSa = True
                 GmMODE = 1
                 Timer1.Enabled = True
+                Timer2.Enabled = True
                 開始 = timeGetTime()
                 SndGO(0)
                 USETIME = 0
@@ -1028,7 +1029,7 @@ FPNNX113:
 
             If K_CK1 Then
                 ST_HYO.Visible = True
-                NowAtMSG = K_NAM(Jundat(MAXNM))
+                NowAtMSG = K_NAM(Jundat(MAXNM - 1))
                 ST_HYO.Text = NowAtMSG
             End If
 
@@ -1543,6 +1544,7 @@ GAMEN_SET_E:
             Dim rd As data2
             FileGet(FileNum41, rd, CKnum)
             SDAT(CKnum) = rd.b1
+            Predat(CKnum) = rd.b1
             ' -1 marks an empty record, as written by DataClr, so MAXNM becomes the first free
             ' slot. If all 1000 records are used, the For loop leaves CKnum at 1001.
             If (SDAT(CKnum) = -1) Then GoTo SHOKIDATA_GOSUB_ENDDATA1
