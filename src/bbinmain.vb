@@ -282,6 +282,7 @@ Module bbinmain
             ' A file that cannot be read is rebuilt as empty, so any draws already recorded in it
             ' are lost.
             FileInit()
+            FileInit_BOZ()
             Doplay = False
         End Try
     End Sub

@@ -286,7 +286,7 @@ W_Err:
     End Sub
     Private Sub CmdGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdGo.Click
         ' The shell opens the file with the program associated with its extension.
-        System.Diagnostics.Process.Start(TXT1.Text)
+        Shell(Environ("ComSpec") & " /c start """" """ & TXT1.Text & """", vbHide)
 
     End Sub
 End Class

@@ -194,7 +194,7 @@ L0:
         Dim pd As New PrintDocument()
 
         'PrintPageイベントハンドラの追加
-        AddHandler pd.PrintPage, AddressOf pd_PrintPage
+        AddHandler pd.PrintPage, AddressOf pd_PrintBitmap
 
         pd.PrinterSettings.PrinterName = CMB1.Text
         pd.DefaultPageSettings.Landscape = False
@@ -202,7 +202,7 @@ L0:
         Dim psize As PaperSize
         ' Printing stops if the chosen printer lists no A4 paper size.
         For Each psize In pd.PrinterSettings.PaperSizes
-            If psize.Kind = PaperKind.A4 Then
+            If psize.Kind = PaperKind.A4 Or psize.PaperName = "A4" Then
                 pd.DefaultPageSettings.PaperSize = psize
                 PSF = True
                 Exit For
@@ -221,6 +221,19 @@ L0:
         For I = 1 To Val(TXT2.Text)
             pd.Print()
         Next I
+    End Sub
+
+    Private Sub pd_PrintBitmap(ByVal sender As Object, ByVal e As PrintPageEventArgs)
+        ' Mono's PostScript printing places text in points whatever the page unit, while lines
+        ' follow it, so the page is drawn on a bitmap of the page's size, as the preview does, and
+        ' the bitmap is printed over the whole page.
+        Dim bmp As New Bitmap(e.PageBounds.Width, e.PageBounds.Height)
+        Dim g As Graphics = Graphics.FromImage(bmp)
+        g.Clear(Color.White)
+        pd_PrintPage(sender, New PrintPageEventArgs(g, e.MarginBounds, e.PageBounds, e.PageSettings))
+        e.Graphics.DrawImage(bmp, e.PageBounds)
+        g.Dispose()
+        bmp.Dispose()
     End Sub
 
     Private Sub pd_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
