@@ -1103,8 +1103,8 @@ E1:
                 set_fx.ShowDialog()
             End If
         End If
-        ' Returns 3 when there are fewer rows than the prize count GK_hon, and 1 otherwise.
-        If GK_hon > K_TC2 Then
+        ' Returns 3 when there are fewer rows than the prize count ATA_KAZU, and 1 otherwise.
+        If ATA_KAZU > K_TC2 Then
             r1 = MsgBox("外部データ数が当たりの設定数に足りません！", MsgBoxStyle.Critical, "設定の誤り")
             G_Uty_end = 3
         Else
@@ -1234,7 +1234,7 @@ E1:
                 set_fx.ShowDialog()
             End If
         End If
-        If GK_hon > K_TC2 Then
+        If ATA_KAZU > K_TC2 Then
             r1 = MsgBox("外部データ数が当たりの設定数に足りません！", MsgBoxStyle.Critical, "設定の誤り")
             G_Uty_end = 3
         Else

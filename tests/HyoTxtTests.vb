@@ -18,6 +18,10 @@ Public Class HyoTxtTests
         RcsvFl = csv
         RcsvRetu = 2
         MojiKind = 0
+        ' The loaders refuse a file with fewer rows than prizes: three prizes for the three rows.
+        For t = 0 To 11
+            K_HON(t) = If(t < 3, 1, 0)
+        Next
         DataSet()
         DataRead()
         FileInit()
