@@ -936,7 +936,9 @@ FPNNX113:
         LB1.Left = 20
         LB1.Width = Me.Width - 40
         LB1.Top = FitcY1
-        LB1.Height = FHet1
+        ' Mono draws nothing of a line taller than its label, so the label keeps at least the
+        ' font's height, as set_g3's preview sizes it from the font.
+        LB1.Height = Math.Max(FHet1, LB1.PreferredHeight)
         LB1.TextAlign = TxtAlign(Fitch1)
         LB1.Visible = True
 
@@ -944,7 +946,7 @@ FPNNX113:
         LB2.Left = 20
         LB2.Width = Me.Width - 40
         LB2.Top = FitcY2
-        LB2.Height = FHet2
+        LB2.Height = Math.Max(FHet2, LB2.PreferredHeight)
         LB2.TextAlign = TxtAlign(Fitch2)
         LB2.Visible = (RcsvRetu >= 2)
 
