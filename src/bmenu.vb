@@ -555,6 +555,7 @@ EEE:
     Private Sub NM214_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN214.Click
         Dim ColGamFrm As New bbb_colgam
         ColGamFrm.ShowDialog()
+        ColGamFrm.Dispose()
 
     End Sub
 
