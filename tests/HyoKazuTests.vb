@@ -25,27 +25,6 @@ Public Class HyoKazuTests
         Return menu
     End Function
 
-    ''' <summary>Runs look on the screen once open() has shown it modally, then closes it if still open.</summary>
-    Private Shared Sub OnScreen(open As Action, look As Action(Of hyo_kazu))
-        Dim failed As Exception = Nothing
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   Dim f = Application.OpenForms.OfType(Of hyo_kazu)().FirstOrDefault()
-                                   If f Is Nothing OrElse Not f.Visible Then Exit Sub
-                                   t.Stop()
-                                   Try
-                                       look(f)
-                                   Catch ex As Exception
-                                       failed = ex
-                                   End Try
-                                   If Not f.IsDisposed Then f.Close()
-                               End Sub
-            t.Start()
-            open()
-        End Using
-        If failed IsNot Nothing Then Throw New Exception(failed.Message, failed)
-    End Sub
-
     ''' <summary>A key or mouse button as the user gives it: the control's own event.</summary>
     Private Shared Sub Raise(c As Control, e As EventArgs)
         Dim name = If(TypeOf e Is KeyEventArgs, "OnKeyDown", "OnMouseDown")
@@ -67,7 +46,7 @@ Public Class HyoKazuTests
         WinnerCK = True
         Dim texts As New List(Of String), frames = 0, label = ""
         Dim stillOpen = False
-        OnScreen(AddressOf menu.MN002.PerformClick,
+        OnScreen(Of hyo_kazu)(AddressOf menu.MN002.PerformClick,
                  Sub(f)
                      For i = 0 To 19
                          texts.Add(Cell(f, i).Text)
@@ -96,7 +75,7 @@ Public Class HyoKazuTests
         ' During a draw main1 (and main2) open the default instance, which is disposed on close
         ' and so opens anew each time.
         For round = 1 To 2
-            OnScreen(Sub() BBINGO7.My.MyProject.Forms.hyo_kazu.ShowDialog(),
+            OnScreen(Of hyo_kazu)(Sub() BBINGO7.My.MyProject.Forms.hyo_kazu.ShowDialog(),
                      Sub(f)
                          pages.Add(f.LB1.Text)
                          Raise(f, New KeyEventArgs(Keys.Space))
@@ -123,7 +102,7 @@ Public Class HyoKazuTests
         WinnerCK = True
         Dim marked = "x", frameKept = False, pastEnd = "", afterUndo = ""
         Dim left As New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)
-        OnScreen(AddressOf menu.MN002.PerformClick,
+        OnScreen(Of hyo_kazu)(AddressOf menu.MN002.PerformClick,
                  Sub(f)
                      Raise(Cell(f, 1), left)
                      marked = Cell(f, 1).Text
@@ -141,7 +120,7 @@ Public Class HyoKazuTests
         Assert.Equal(3L, DataGetNM() - 1)
         ' A second click asks, and Yes unmarks.
         Ui.Answering(DialogResult.Yes)
-        OnScreen(AddressOf menu.MN002.PerformClick,
+        OnScreen(Of hyo_kazu)(AddressOf menu.MN002.PerformClick,
                  Sub(f)
                      Raise(Cell(f, 1), left)
                      afterUndo = Cell(f, 1).Text

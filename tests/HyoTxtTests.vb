@@ -31,26 +31,12 @@ Public Class HyoTxtTests
         Return menu
     End Function
 
-    ''' <summary>Opens the screen from the menu, runs look on it and closes it.</summary>
+    ''' <summary>Opens the screen from the menu, runs look on it and closes both.</summary>
     Private Shared Sub OnScreen(menu As bmenu, look As Action(Of hyo_txt))
-        Dim failed As Exception = Nothing
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   Dim f = Application.OpenForms.OfType(Of hyo_txt)().FirstOrDefault()
-                                   If f Is Nothing OrElse Not f.Visible Then Exit Sub
-                                   t.Stop()
-                                   Try
-                                       look(f)
-                                   Catch ex As Exception
-                                       failed = ex
-                                   End Try
-                                   If Not f.IsDisposed Then f.Close()
-                               End Sub
-            t.Start()
-            menu.MN002.PerformClick()
-        End Using
-        menu.Close()
-        If failed IsNot Nothing Then Throw New Exception(failed.Message, failed)
+        Ui.OnScreen(Of hyo_txt)(Sub()
+                                    menu.MN002.PerformClick()
+                                    menu.Close()
+                                End Sub, look)
     End Sub
 
     <Fact>

@@ -51,18 +51,7 @@ Public Class Main5Tests
         Dim menu As New bmenu()
         menu.Show()
         Ui.Pump()
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   Dim f = Application.OpenForms.OfType(Of main5)().FirstOrDefault()
-                                   If f IsNot Nothing AndAlso f.Visible Then
-                                       t.Stop()
-                                       drive(f)
-                                       f.Close()
-                                   End If
-                               End Sub
-            t.Start()
-            menu.MN001.PerformClick()
-        End Using
+        Ui.OnScreen(Of main5)(AddressOf menu.MN001.PerformClick, drive)
         menu.Close()
     End Sub
 

@@ -33,6 +33,27 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>Runs look on the form of type T once open() has shown it modally, then closes it if still open.</summary>
+    Public Sub OnScreen(Of T As Form)(open As Action, look As Action(Of T))
+        Dim failed As Exception = Nothing
+        Using timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick, Sub()
+                                       Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                       If f Is Nothing OrElse Not f.Visible Then Exit Sub
+                                       timer.Stop()
+                                       Try
+                                           look(f)
+                                       Catch ex As Exception
+                                           failed = ex
+                                       End Try
+                                       If Not f.IsDisposed Then f.Close()
+                                   End Sub
+            timer.Start()
+            open()
+        End Using
+        If failed IsNot Nothing Then Throw New Exception(failed.Message, failed)
+    End Sub
+
     ''' <summary>Runs the form message loop for the given time.</summary>
     Public Sub Pump(Optional ms As Integer = 200)
         Dim until = Now.AddMilliseconds(ms)
