@@ -110,17 +110,19 @@ Public Class ToolsTests
         KanKyouInit()
         ' cups-pdf writes each job as a PDF in the user's ~/PDF.
         Dim pdfDir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim before = If(Directory.Exists(pdfDir), Directory.GetFiles(pdfDir, "*.pdf").Length, 0)
+        ' A new scheduler numbers its jobs from 1 again, and cups-pdf then overwrites job_1.pdf: count by time.
+        Dim since = Now.AddSeconds(-1)
+        Dim printed = Function() If(Directory.Exists(pdfDir), Directory.GetFiles(pdfDir, "*.pdf").Count(Function(f) File.GetLastWriteTime(f) >= since), 0)
         Dim sheet As New bin_prn()
         sheet.Show()
         sheet.TXT2.Text = "2"
         sheet.CmdPrn.PerformClick()
         Dim until = Now.AddSeconds(60)
-        Do While Directory.GetFiles(pdfDir, "*.pdf").Length < before + 2 AndAlso Now < until
+        Do While printed() < 2 AndAlso Now < until
             Ui.Pump(200)
         Loop
         Assert.Contains(Ui.Messages, Function(m) m.Contains("出力しますか？ (2部)"))
-        Assert.Equal(before + 2, Directory.GetFiles(pdfDir, "*.pdf").Length)
+        Assert.Equal(2, printed())
         ' The last printed sheet: column c holds 15c+1 to 15c+15, with no number twice.
         Dim cells = CType(GetType(bin_prn).GetField("PPDAT", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(sheet), Integer())
         For i = 0 To 24
