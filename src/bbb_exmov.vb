@@ -71,9 +71,9 @@ Public Class bbb_exmov
 
     NUN3.Value = (ReachT3)
     '色彩表示間隔
-    NUN4.Value = (TINT1)
+    NUN4.Value = (DINT1)
     '文字表示間隔
-    NUN5.Value = (DINT1)
+    NUN5.Value = (TINT1)
 
     '最後数字停止
     NUN6.Value = (LastTime)
@@ -204,9 +204,9 @@ Public Class bbb_exmov
 
     ReachT3 = Convert.ToInt16(NUN3.Value)
 
-    TINT1 = Convert.ToInt16(NUN4.Value)
+    DINT1 = Convert.ToInt16(NUN4.Value)
 
-    DINT1 = Convert.ToInt16(NUN5.Value)
+    TINT1 = Convert.ToInt16(NUN5.Value)
 
     '最後数
     LastTime = Convert.ToInt16(NUN6.Value)
@@ -362,8 +362,8 @@ ERR_Ren:
     SlowTime = 5
     SlowAdd = 10
     ReachT3 = 5
-    TINT1 = 10
-    DINT1 = 50
+    DINT1 = 10
+    TINT1 = 50
     LastTime = 3
     DINT2 = 5
 
@@ -373,9 +373,9 @@ ERR_Ren:
 
     NUN3.Value = (ReachT3)
 
-    NUN4.Value = (TINT1)
+    NUN4.Value = (DINT1)
 
-    NUN5.Value = (DINT1)
+    NUN5.Value = (TINT1)
 
     NUN6.Value = (LastTime)
     NUN7.Value = (DINT2)
@@ -399,7 +399,7 @@ ERR_Ren:
   Private Sub NUN4_ValueChanged(sender As Object, e As EventArgs) Handles NUN4.ValueChanged
     '3択停止 	色彩表示間隔
 
-    TINT1 = Convert.ToInt16(NUN4.Value)
+    DINT1 = Convert.ToInt16(NUN4.Value)
 
   End Sub
 
@@ -433,7 +433,7 @@ ERR_Ren:
   Private Sub NUN5_ValueChanged(sender As Object, e As EventArgs) Handles NUN5.ValueChanged
     '3択停止	文字表示間隔
 
-    DINT1 = Convert.ToInt16(NUN5.Value)
+    TINT1 = Convert.ToInt16(NUN5.Value)
 
   End Sub
 

@@ -178,6 +178,8 @@ Public Class SettingsDialogTests
     Public Sub ReachAndBackgroundSettingsComeBack()
         Dim x = Open(Of bbb_exmov)()
         x.NUN1.Value = 7
+        x.NUN4.Value = 5
+        x.NUN5.Value = 99
         Register(x.CmdUpd)
         Dim img = Path.Combine(AppDir, "bktest.png")
         Using b As New Bitmap(8, 8)
@@ -206,5 +208,11 @@ Public Class SettingsDialogTests
         Assert.Equal(7, SlowTime)
         Assert.False(DsaGamFl)
         Assert.Equal(img, AtaGamNm(3))
+        ' 色彩表示間隔 (1/100 s) paces the play screen's colour timer; 文字表示間隔 its number change.
+        Assert.Equal(99, TINT1)
+        Dim play As New main2()
+        play.Show()
+        Assert.Equal(50, play.Timer3.Interval)
+        play.Close()
     End Sub
 End Class
