@@ -860,7 +860,7 @@ Partial Class main2
         Me.Name = "main2"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Form2"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -334,7 +334,7 @@ Partial Class main4
         Me.Controls.Add(Me.LBDummy)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "main4"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Form2"
         CType(Me.PIC1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PIC2, System.ComponentModel.ISupportInitialize).EndInit()

@@ -571,7 +571,7 @@ Partial Class main5
         Me.Controls.Add(Me.LBY)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "main5"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Form5"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -154,4 +154,16 @@ Public Class Main2Tests
         Assert.Equal(14L, Predat(5))
         Assert.Contains(Ui.Messages, Function(m) m.Contains("残り本数がありません"))
     End Sub
+
+    <Fact>
+    Public Sub ChosenWindowSizeAndPlaceAreKept()
+        ' 設定2 > 位置とサイズ: size 任意 800x600, place 任意 100,50.
+        QuickGame(Sub()
+                      UserSize = True : UserSzXX = 800 : UserSzYY = 600
+                      UserItch = True : UserXX = 100 : UserYY = 50
+                  End Sub)
+        Dim place As Rectangle
+        Play(Sub(f) place = f.Bounds)
+        Assert.Equal(New Rectangle(100, 50, 800, 600), place)
+    End Sub
 End Class
