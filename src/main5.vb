@@ -248,6 +248,16 @@ Public Class main5
     Private Sub RowHyo(ByVal NM As Long)
         LB1.Text = Oname1(NM)
         LB2.Text = Oname2(NM)
+        LinesFit()
+    End Sub
+    ''' <summary>
+    ''' Mono draws nothing of a line taller than its label, and a label's PreferredHeight depends
+    ''' on its text (Latin and Japanese measure differently), so each line keeps at least the
+    ''' height of the text it now shows, and FHet1/FHet2 as set in set_g3 at the least.
+    ''' </summary>
+    Private Sub LinesFit()
+        LB1.Height = Math.Max(FHet1, LB1.PreferredHeight)
+        LB2.Height = Math.Max(FHet2, LB2.PreferredHeight)
     End Sub
     Private Sub RowHyo25(ByVal i As Integer, ByVal NM As Long)
         LBAX(i).Text = Oname1(NM)
@@ -936,9 +946,6 @@ FPNNX113:
         LB1.Left = 20
         LB1.Width = Me.Width - 40
         LB1.Top = FitcY1
-        ' Mono draws nothing of a line taller than its label, so the label keeps at least the
-        ' font's height, as set_g3's preview sizes it from the font.
-        LB1.Height = Math.Max(FHet1, LB1.PreferredHeight)
         LB1.TextAlign = TxtAlign(Fitch1)
         LB1.Visible = True
 
@@ -946,7 +953,6 @@ FPNNX113:
         LB2.Left = 20
         LB2.Width = Me.Width - 40
         LB2.Top = FitcY2
-        LB2.Height = Math.Max(FHet2, LB2.PreferredHeight)
         LB2.TextAlign = TxtAlign(Fitch2)
         LB2.Visible = (RcsvRetu >= 2)
 
@@ -957,6 +963,7 @@ FPNNX113:
             LB1.Text = StartMOJI1
             LB2.Text = StartMOJI2
         End If
+        LinesFit()
         BeginFlg_1 = False
         BeginFlg_4 = True
         BeginFlg_16 = True

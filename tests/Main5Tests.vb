@@ -109,4 +109,38 @@ Public Class Main5Tests
         Assert.Contains(Ui.Messages, Function(m) m.Contains("外部データ数が当たりの設定数に足りません"))
         Assert.Equal(1, DataGetNM())
     End Sub
+
+    <Fact>
+    Public Sub EveryLineHoldsTheTextItShowsWhateverCameBefore()
+        ' Latin idle lines, a Japanese-only row, idle again, then a row of Latin letters and digits
+        ' (fixed to 1等, the last slot). Mono draws nothing of a line taller than its label, and a
+        ' label's preferred height depends on its text.
+        Prepare(2, New UTF8Encoding(False), {1, 1}, fixedRow:=2)
+        File.WriteAllText(RcsvFl, "山田太郎,営業部,0" & vbCrLf & "Room 42,ABC123,1" & vbCrLf)
+        StartMOJI1 = "READY1"
+        StartMOJI2 = "READY2"
+        StartAst = True
+        HyoFlz = 1
+        NDataR(1, RcsvRetu)
+        DataSet()
+        Dim f As New main5()
+        Dim cut As New List(Of String)
+        Using watch As New Timer With {.Interval = 20}
+            AddHandler watch.Tick, Sub()
+                                       For Each l In {f.LB1, f.LB2}
+                                           If l.Visible AndAlso l.Height < l.PreferredHeight Then cut.Add(l.Text)
+                                       Next
+                                   End Sub
+            watch.Start()
+            f.Show()
+            Ui.Pump()
+            Press(f)
+            Ui.Pump()
+            Press(f)
+            Ui.Pump()
+        End Using
+        f.Close()
+        Assert.Equal({1L, 2L}, {Predat(1), Predat(2)})
+        Assert.Empty(cut.Distinct())
+    End Sub
 End Class
