@@ -446,6 +446,7 @@ Public Class bmenu
     Private Sub MN205_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN205.Click
         Dim B_RCH As New bbb_rch
         B_RCH.ShowDialog()
+        B_RCH.Dispose()
     End Sub
     Private Sub MN301_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN301.Click
 

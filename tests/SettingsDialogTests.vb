@@ -172,6 +172,16 @@ Public Class SettingsDialogTests
         Register(d.CmdUpd)
         Assert.Contains(Ui.Messages, Function(m) m.Contains("ディスプレイモードに設定できません"))
         Assert.False(DisPlayMode)
+        ' Through the menu, the dialog is disposed once closed (Mono's finalizer on an undisposed one
+        ' ended the program).
+        r.Close()
+        Dim menu As New bmenu()
+        menu.Show()
+        Ui.Pump()
+        Dim shown As bbb_rch = Nothing
+        OnScreen(Of bbb_rch)(AddressOf menu.MN205.PerformClick, Sub(f) shown = f)
+        menu.Close()
+        Assert.True(shown.IsDisposed)
     End Sub
 
     <Fact>
