@@ -938,6 +938,8 @@ FPNNX113:
             Me.Refresh()
             Dim rr1 As Long
             If Retry55 Then
+                ' The replaced draw goes to BOZBOZ.REC, and is excluded from later draws.
+                BozMaxNm = DataPutBoz(Predat(MAXNM - 1), NowAtari(MAXNM - 1))
                 rr1 = DataPutNM(SeedDat, MAXNM - 1)
             Else
                 rr1 = DataPutNM(SeedDat, MAXNM)
@@ -1552,6 +1554,7 @@ GAMEN_SET_E:
 SHOKIDATA_GOSUB_ENDDATA1:
         MAXNM = CKnum
         FileClose(FileNum41)
+        BozMaxNm = DataGetBoz() - 1
         Exit Sub
 
 SHOKIDATA_GOSUB_ERR:

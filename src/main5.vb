@@ -668,6 +668,8 @@ FPNNX113:
         Else
             Application.DoEvents()
             Me.Refresh()
+            ' A retry's replaced draw goes to BOZBOZ.REC, and is excluded from later draws.
+            If Retry55 Then BozMaxNm = DataPutBoz(Predat(RetryNM), NowAtari(RetryNM))
             Dim rr1 As Long = DataPutNM(SeedDat, RetryNM)
         End If
 
@@ -1234,6 +1236,7 @@ GAMEN_SET_E:
         ' DataGetNM sets MAXNM and loads Predat, which GAMEN_SET, DouSaGam_SET and the exclusion
         ' checks read, so it must run first.
         MAXNM = DataGetNM()
+        BozMaxNm = DataGetBoz() - 1
         GmMODE = 0
         If (TrsFlg) Then
             BkGamUse = False

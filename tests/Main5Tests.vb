@@ -143,4 +143,24 @@ Public Class Main5Tests
         Assert.Equal({1L, 2L}, {Predat(1), Predat(2)})
         Assert.Empty(cut.Distinct())
     End Sub
+
+    <Fact>
+    Public Sub RetryKeepsTheReplacedRowAndNeverDrawsItAgain()
+        Prepare(3, New UTF8Encoding(False), {2})
+        PlayFromMenu(Sub(f)
+                         Press(f)
+                         ' z: the next draw redraws slot 1.
+                         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                             Invoke(f, {New KeyEventArgs(Keys.Z)})
+                         Press(f)
+                     End Sub)
+        Dim replaced = BozDat(1)
+        ' A restart holds none of it until the draw screen reads BOZBOZ.REC.
+        BozMaxNm = 0
+        PlayFromMenu(AddressOf Press)
+        Assert.Equal(2L, DataGetBoz())
+        Assert.Equal(replaced, BozDat(1))
+        Assert.Equal(NowAtari(1), BozNM(1))
+        Assert.Equal(6L, replaced + Predat(1) + Predat(2))
+    End Sub
 End Class
