@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports BBINGO7
 
 ''' <summary>The number results screen hyo_kazu (ゲーム > 当り表示 for bingo and number range).</summary>
@@ -24,12 +23,6 @@ Public Class HyoKazuTests
         Next
         Return menu
     End Function
-
-    ''' <summary>A key or mouse button as the user gives it: the control's own event.</summary>
-    Private Shared Sub Raise(c As Control, e As EventArgs)
-        Dim name = If(TypeOf e Is KeyEventArgs, "OnKeyDown", "OnMouseDown")
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     Private Shared Function Cell(f As Form, i As Integer) As Control
         Return f.Controls("LBN" & i)

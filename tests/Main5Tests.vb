@@ -150,8 +150,7 @@ Public Class Main5Tests
         PlayFromMenu(Sub(f)
                          Press(f)
                          ' z: the next draw redraws slot 1.
-                         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                             Invoke(f, {New KeyEventArgs(Keys.Z)})
+                         Raise(f, New KeyEventArgs(Keys.Z))
                          Press(f)
                      End Sub)
         Dim replaced = BozDat(1)

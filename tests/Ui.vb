@@ -54,6 +54,12 @@ Public Module Ui
         If failed IsNot Nothing Then Throw New Exception(failed.Message, failed)
     End Sub
 
+    ''' <summary>A key or mouse button as the user gives it: the control's own event.</summary>
+    Public Sub Raise(c As Control, e As EventArgs)
+        Dim name = If(TypeOf e Is KeyEventArgs, "OnKeyDown", "OnMouseDown")
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
     ''' <summary>Runs the form message loop for the given time.</summary>
     Public Sub Pump(Optional ms As Integer = 200)
         Dim until = Now.AddMilliseconds(ms)
