@@ -2,6 +2,7 @@ Public Class hyo_backgam
 
     Private Sub hyo_backgam_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Me.Close()
+        Me.BackgroundImage.Dispose()
         Me.Dispose()
     End Sub
 
@@ -21,6 +22,7 @@ Public Class hyo_backgam
 
     Private Sub hyo_backgam_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
         Me.Close()
+        Me.BackgroundImage.Dispose()
         Me.Dispose()
     End Sub
 End Class

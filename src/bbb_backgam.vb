@@ -152,6 +152,7 @@ Public Class bbb_backgam
         If AtaUse(Gindex) = 1 Then
             LB11.Text = "ファイル名 : " & AtaGamNm(Gindex)
             LB12.Text = "ファイルサイズ : " & Format(FileLen(AtaGamNm(Gindex)), "#,###") & " Byte"
+            PIC99.Image?.Dispose()
             PIC99.Image = Image.FromFile(AtaGamNm(Gindex))
 
             ' PIC99 stays hidden and has AutoSize on; its size follows the loaded image and is
@@ -178,7 +179,7 @@ Public Class bbb_backgam
         Dim dlg As New OpenFileDialog()
 
         With dlg
-            .InitialDirectory = AtaGamNm(Gindex)
+            If AtaGamNm(Gindex) <> "" Then .InitialDirectory = IO.Path.GetDirectoryName(AtaGamNm(Gindex))
             .Filter = "画像ﾌｧｲﾙ(BMP/GIF/JPG/PNG)|*.BMP;*.GIF;*.JPG;*.PNG|すべてのファイル(*.*)|*.*"
             .FilterIndex = 1
             .RestoreDirectory = True
@@ -186,10 +187,19 @@ Public Class bbb_backgam
 
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
+            ' A file that is not an image is refused and the slot keeps its previous choice.
+            Dim img As Image
+            Try
+                img = Image.FromFile(dlg.FileName)
+            Catch
+                Dim Ans As Short = MsgBox("画像ファイルが読み込めません！" & vbCrLf & dlg.FileName, vbExclamation, "背景画像")
+                Exit Sub
+            End Try
             AtaGamNm(Gindex) = dlg.FileName
 
             AtaUse(Gindex) = 1
-            PicBk(Gindex).Image = Image.FromFile(AtaGamNm(Gindex))
+            PicBk(Gindex).Image?.Dispose()
+            PicBk(Gindex).Image = img
 
         End If
 
@@ -234,6 +244,7 @@ L0:
             If ret <> vbYes Then Exit Sub
 
             AtaGamNm(Gindex) = ""
+            PicBk(Gindex).Image?.Dispose()
             PicBk(Gindex).Image = Nothing
             AtaUse(Gindex) = 0
         End If
@@ -251,6 +262,7 @@ L0:
         i = 0
         Do
             AtaGamNm(i) = ""
+            PicBk(i).Image?.Dispose()
             PicBk(i).Image = Nothing
             AtaUse(i) = 0
 

@@ -83,17 +83,19 @@ Public Class bbb_colgam
         SYOK5 = (hyoK5 * Gam_W) / Gam_H
         PIC1.Width = SYOK5
         xx1 = PIC1.Left
-        yy1 = PIC1.Left
+        yy1 = PIC1.Top
 
         ' Screen-to-preview scale. For example, 360 / 1080 = 1/3, so a 1280-pixel-wide window is
         ' drawn 426 pixels wide.
         KeiSuu = hyoK5 / Gam_H
         If TrsFlg = True Then
             If System.IO.File.Exists(TransFlname) = True Then
+                PIC2.Image?.Dispose()
                 PIC2.Image =
                     System.Drawing.Image.FromFile(TransFlname)
             End If
         Else
+            PIC2.Image?.Dispose()
             PIC2.Image = Nothing
         End If
 
@@ -292,12 +294,14 @@ ErrorTrap:
     Private Sub OPA1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OPA1.CheckedChanged
         If OPA1.Checked = True Then
             If System.IO.File.Exists(TransFlname) = True Then
+                PIC2.Image?.Dispose()
                 PIC2.Image =
                     System.Drawing.Image.FromFile(TransFlname)
             End If
 
             TrsFlg = True
         Else
+            PIC2.Image?.Dispose()
             PIC2.Image = Nothing
             TrsFlg = False
         End If

@@ -123,7 +123,8 @@ Public Class bbb_exmov
     If TestMOV Then
       TestMOV = False
       CmdTst.Text = "テスト(&T)"
-      Timer1.Enabled = False
+      ' Timer1 ends every running test, so it keeps going while another one runs.
+      Timer1.Enabled = TestMOV2 Or TestMOV3
       Timer2.Enabled = False
       Timer3.Enabled = False
 
@@ -155,7 +156,7 @@ Public Class bbb_exmov
       '	STOP
       CmdTst2.Text = "テスト(&U)"
       TestMOV2 = False
-      Timer1.Enabled = False
+      Timer1.Enabled = TestMOV Or TestMOV3
       Timer4.Enabled = False
       Timer6.Enabled = False
     Else
@@ -178,7 +179,7 @@ Public Class bbb_exmov
       '	STOP
       CmdTst3.Text = "テスト(&V)"
       TestMOV3 = False
-      Timer1.Enabled = False
+      Timer1.Enabled = TestMOV Or TestMOV2
       Timer5.Enabled = False
     Else
       DouSaTime = NUN6.Value
@@ -393,6 +394,11 @@ ERR_Ren:
     Picx9.BackColor = System.Drawing.ColorTranslator.FromWin32(16777215)
     Picx10.BackColor = System.Drawing.ColorTranslator.FromWin32(16777215)
     PIcx11.BackColor = System.Drawing.ColorTranslator.FromWin32(16777215)
+    ' The blink colours follow the swatches, as PicBk_Click does.
+    For I As Integer = 0 To 5
+      Bck1(I) = System.Drawing.ColorTranslator.ToOle(PicBk(I).BackColor)
+      Fck1(I) = System.Drawing.ColorTranslator.ToOle(PicBk(I + 6).BackColor)
+    Next
 
   End Sub
 

@@ -67,6 +67,14 @@ Update_err:
 
 
 
+    ''' <summary>
+    ''' The spinners write the shared settings as they change, so closing without 登録 reads the
+    ''' saved ones back.
+    ''' </summary>
+    Private Sub bbb_rch_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Call bbinmain.DataRead()
+    End Sub
+
     Private Sub NUN1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles NUN1.ValueChanged
         bbinmain.ReachNo = NUN1.Value
     End Sub

@@ -53,7 +53,7 @@ Public Class bbb_snd
 
             ' A cancelled dialog leaves the box unchanged. RestoreDirectory puts the process
             ' working directory back after the dialog closes.
-            .InitialDirectory = TXT1.Text
+            If TXT1.Text <> "" Then .InitialDirectory = IO.Path.GetDirectoryName(TXT1.Text)
             .Filter = _
             "wav files (*.wav)|*.wav"
 
@@ -103,7 +103,7 @@ ErrorHandler:
 
         With openFD
 
-            .InitialDirectory = TXT2.Text
+            If TXT2.Text <> "" Then .InitialDirectory = IO.Path.GetDirectoryName(TXT2.Text)
             .Filter = _
             "wav files (*.wav)|*.wav"
 
@@ -142,6 +142,8 @@ ErrorHandler:
     End Sub
 
     Private Sub TS1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TS1.Click
+        ' A path that does not play (empty, missing, not a wave file) is named in a message.
+        On Error GoTo TsErr
         ' Clicks are ignored while another sound's test is running. My.Computer.Audio plays one
         ' sound at a time, so a Stop from here would cut off the other test.
         If Tstsnd2 Or Tstsnd3 Or Tstsnd4 Or Tstsnd5 Or Tstsnd6 Then
@@ -159,9 +161,13 @@ ErrorHandler:
                 TS1.Text = "テスト(&G)"
             End If
         End If
+        Exit Sub
+TsErr:
+        MsgBox(TXT1.Text & " : " & Err.Description)
     End Sub
 
     Private Sub TS2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TS2.Click
+        On Error GoTo TsErr
         If Tstsnd1 Or Tstsnd3 Or Tstsnd4 Or Tstsnd5 Or Tstsnd6 Then
             Exit Sub
         Else
@@ -175,8 +181,12 @@ ErrorHandler:
                 TS2.Text = "テスト(&H)"
             End If
         End If
+        Exit Sub
+TsErr:
+        MsgBox(TXT2.Text & " : " & Err.Description)
     End Sub
     Private Sub TS3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TS3.Click
+        On Error GoTo TsErr
         If Tstsnd1 Or Tstsnd2 Or Tstsnd4 Or Tstsnd5 Or Tstsnd6 Then
             Exit Sub
         Else
@@ -190,9 +200,13 @@ ErrorHandler:
                 TS3.Text = "テスト(&I)"
             End If
         End If
+        Exit Sub
+TsErr:
+        MsgBox(TXT3.Text & " : " & Err.Description)
     End Sub
 
     Private Sub TS4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TS4.Click
+        On Error GoTo TsErr
         If Tstsnd1 Or Tstsnd2 Or Tstsnd3 Or Tstsnd5 Or Tstsnd6 Then
             Exit Sub
         Else
@@ -206,9 +220,13 @@ ErrorHandler:
                 TS4.Text = "テスト(&J)"
             End If
         End If
+        Exit Sub
+TsErr:
+        MsgBox(TXT4.Text & " : " & Err.Description)
     End Sub
 
     Private Sub TS5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TS5.Click
+        On Error GoTo TsErr
         If Tstsnd1 Or Tstsnd2 Or Tstsnd3 Or Tstsnd4 Or Tstsnd6 Then
             Exit Sub
         Else
@@ -222,9 +240,13 @@ ErrorHandler:
                 TS5.Text = "テスト(&K)"
             End If
         End If
+        Exit Sub
+TsErr:
+        MsgBox(TXT5.Text & " : " & Err.Description)
     End Sub
 
     Private Sub TS6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TS6.Click
+        On Error GoTo TsErr
         If Tstsnd1 Or Tstsnd2 Or Tstsnd3 Or Tstsnd4 Or Tstsnd5 Then
             Exit Sub
         Else
@@ -238,6 +260,9 @@ ErrorHandler:
                 TS6.Text = "テスト(&L)"
             End If
         End If
+        Exit Sub
+TsErr:
+        MsgBox(TXT6.Text & " : " & Err.Description)
     End Sub
 
     Private Sub BT3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT3.Click
@@ -245,7 +270,7 @@ ErrorHandler:
 
         With openFD
 
-            .InitialDirectory = TXT3.Text
+            If TXT3.Text <> "" Then .InitialDirectory = IO.Path.GetDirectoryName(TXT3.Text)
             .Filter = "wav files (*.wav)|*.wav"
 
             .FilterIndex = 1
@@ -263,7 +288,7 @@ ErrorHandler:
 
         With openFD
 
-            .InitialDirectory = TXT4.Text
+            If TXT4.Text <> "" Then .InitialDirectory = IO.Path.GetDirectoryName(TXT4.Text)
             .Filter = "wav files (*.wav)|*.wav"
 
             .FilterIndex = 1
@@ -281,7 +306,7 @@ ErrorHandler:
 
         With openFD
 
-            .InitialDirectory = TXT5.Text
+            If TXT5.Text <> "" Then .InitialDirectory = IO.Path.GetDirectoryName(TXT5.Text)
             .Filter = "wav files (*.wav)|*.wav"
 
             .FilterIndex = 1
@@ -299,7 +324,7 @@ ErrorHandler:
 
         With openFD
 
-            .InitialDirectory = TXT6.Text
+            If TXT6.Text <> "" Then .InitialDirectory = IO.Path.GetDirectoryName(TXT6.Text)
             .Filter = "wav files (*.wav)|*.wav"
 
             .FilterIndex = 1

@@ -72,7 +72,7 @@ L0:
         Dim Ans As Short
 
         With dlg
-            .InitialDirectory = TXT1.Text
+            If TXT1.Text <> "" Then .InitialDirectory = IO.Path.GetDirectoryName(TXT1.Text)
             .Filter = "画像ﾌｧｲﾙ(BMP/GIF/JPG/PNG)|*.BMP;*.GIF;*.JPG;*.PNG|すべてのファイル(*.*)|*.*"
             .FilterIndex = 1
             .RestoreDirectory = True

@@ -320,7 +320,7 @@ Public Class bin_data
             Next i
             LB7.Visible = True
         Else
-            LB7.Visible = True
+            LB7.Visible = False
         End If
 
     End Sub
@@ -340,12 +340,12 @@ Public Class bin_data
     End Sub
 
 	Private Sub TxtH1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtH1.Validating
-        ' The text is compared as a number.
-        If TxtH1.Text < 0 Or 999999 < TxtH1.Text Then
+        ' The text is compared as a number; a blank box (zero is shown blank) or letters count as 0.
+        If Val(TxtH1.Text) < 0 Or 999999 < Val(TxtH1.Text) Then
 			MsgBox("範囲外の数字です！(0-999999)", MsgBoxStyle.Information)
 			e.Cancel = True
 		Else
-			K_TX1 = TxtH1.Text
+			K_TX1 = Val(TxtH1.Text)
 			' "#;;" shows zero as an empty box. Negatives were already rejected above.
 			TxtH1.Text = Format(K_TX1, "#;;")
 		End If
@@ -368,14 +368,14 @@ Public Class bin_data
     End Sub
 
 	Private Sub TxtH2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtH2.Validating
-        If TxtH2.Text < 0 Or 999999 < TxtH2.Text Then
+        If Val(TxtH2.Text) < 0 Or 999999 < Val(TxtH2.Text) Then
 			MsgBox("範囲外の数字です！(0-999999)", MsgBoxStyle.Information)
 			e.Cancel = True
 		ElseIf Val(TxtH2.Text) < Val(TxtH1.Text) Then
 			MsgBox("開始の数より小さい！", MsgBoxStyle.Information)
 			e.Cancel = True
 		Else
-			K_TX2 = TxtH2.Text
+			K_TX2 = Val(TxtH2.Text)
 			TxtH2.Text = Format(K_TX2, "#;;")
 		End If
 	End Sub

@@ -190,7 +190,7 @@ W_Err:
 
         ' ダイアログボックスを開く
         SaveFileDialog1.Title = "ログファイルの保存"
-        SaveFileDialog1.InitialDirectory = TXT1.Text
+        If TXT1.Text <> "" Then SaveFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(TXT1.Text)
         SaveFileDialog1.FileName = "bbinlog.csv"
         SaveFileDialog1.Filter = "csv files (*.csv)|*.csv|txt files (*.txt)|*.txt"
         SaveFileDialog1.FilterIndex = 1
@@ -286,6 +286,10 @@ W_Err:
     End Sub
     Private Sub CmdGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdGo.Click
         ' The shell opens the file with the program associated with its extension.
+        If Not IO.File.Exists(TXT1.Text) Then
+            MsgBox("ログファイルがありません!" + vbCrLf + TXT1.Text, MsgBoxStyle.Exclamation, "ファイルがない")
+            Exit Sub
+        End If
         Shell(Environ("ComSpec") & " /c start """" """ & TXT1.Text & """", vbHide)
 
     End Sub

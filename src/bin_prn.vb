@@ -179,6 +179,8 @@ L0:
         Dim Pform As New PrintPreviewDialog
         Pform.Document = pd
         Pform.ShowDialog()
+        Pform.Dispose()
+        pd.Dispose()
 
     End Sub
 
@@ -275,10 +277,10 @@ L0:
         Dim physicalW As Integer = e.PageBounds.Width
         Dim physicalH As Integer = e.PageBounds.Height
 
-        ' The margins are converted implicitly from the text boxes and are in the same units as
-        ' PageBounds. Non-numeric text raises an error here.
-        marginX = TXT3.Text
-        marginY = TXT4.Text
+        ' The margins come from the text boxes and are in the same units as PageBounds. A blank or
+        ' non-numeric box counts as 0.
+        marginX = Val(TXT3.Text)
+        marginY = Val(TXT4.Text)
 
         '90mmサイズのシール
         If OP3.Checked = True Then
@@ -360,6 +362,7 @@ L0:
                 e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 15), "##"), 2), FP, Brushes.Black, MY, posy1 + (3 * H1))
                 e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 20), "##"), 2), FP, Brushes.Black, MY, posy1 + (4 * H1))
             Next mx
+            FP.Dispose()
         End If
         '75mmサイズのシール
         If OP4.Checked = True Then
@@ -497,9 +500,10 @@ L0:
                 e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 15), "##"), 2), FP, Brushes.Black, MY, posy1 + (3 * H1))
                 e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 20), "##"), 2), FP, Brushes.Black, MY, posy1 + (4 * H1))
             Next mx
-
+            FP.Dispose()
         End If
-
+        P1.Dispose()
+        P2.Dispose()
     End Sub
 
     Private Sub CmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdUpdate.Click

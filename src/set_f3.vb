@@ -55,7 +55,7 @@ Public Class set_f3
         With MyFileDialog
 
             '初期表示するディレクトリを指定する
-            .InitialDirectory = TXT1.Text
+            If TXT1.Text <> "" Then .InitialDirectory = IO.Path.GetDirectoryName(TXT1.Text)
 
             '表示するファイルの種類を指定する
             .Filter = "csv files (*.csv)|*.csv"

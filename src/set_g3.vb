@@ -9,6 +9,8 @@ Public Class set_g3
     Dim TestNM As Short
 
     Private Sub set_g3_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' The background bitmap read from its file in GAM_SET is released with the form.
+        Me.BackgroundImage?.Dispose()
         Me.Dispose()
     End Sub
 
@@ -47,10 +49,10 @@ Public Class set_g3
             Me.Left = UserXX
             Me.Top = UserYY
         Else
-            ' The offset is rounded to whole pixels. For example, width 1920 and user width 1280
+            ' The offset is rounded to whole pixels. For example, screen width 1920 and form width 1280
             ' gives Left 320.
-            Me.Left = (Gam_W - UserSzXX) / 2
-            Me.Top = (Gam_H - UserSzYY) / 2
+            Me.Left = (Gam_W - Me.Width) / 2
+            Me.Top = (Gam_H - Me.Height) / 2
         End If
 
         LB1.Text = StartMOJI1

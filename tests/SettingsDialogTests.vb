@@ -45,6 +45,11 @@ Public Class SettingsDialogTests
     Public Sub DrawSettingsRefuseMistakesAndLockDuringAGame()
         Dim f = Open(Of bin_data)()
         Dim before = Bindat()
+        ' A blank range box (zero is shown blank) and letters count as 0.
+        f.TxtH1.Text = ""
+        f.TxtH2.Text = "abc"
+        f.ValidateChildren()
+        Assert.Equal({0L, 0L}, {K_TX1, K_TX2})
         f.TxtS0.Text = "1000000"
         f.ValidateChildren()
         Assert.Contains(Ui.Messages, Function(m) m.Contains("範囲外の数字です"))
@@ -187,6 +192,10 @@ Public Class SettingsDialogTests
     <Fact>
     Public Sub ReachAndBackgroundSettingsComeBack()
         Dim x = Open(Of bbb_exmov)()
+        ' 初期値 also resets the blink colours that the swatches show.
+        Bck1(0) = 0
+        x.CmdUsl.PerformClick()
+        Assert.Equal(255L, Bck1(0))
         x.NUN1.Value = 7
         x.NUN4.Value = 5
         x.NUN5.Value = 99

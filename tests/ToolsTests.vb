@@ -77,8 +77,12 @@ Public Class ToolsTests
         Dim log As New bin_out()
         log.Show()
         log.CmdGo.PerformClick()
-        log.Close()
         Assert.Equal(Path.Combine(AppDir, "bbinlog.csv"), Opened(record))
+        ' A path with no file is named in a message.
+        log.TXT1.Text = Path.Combine(AppDir, "nolog.csv")
+        log.CmdGo.PerformClick()
+        log.Close()
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("nolog.csv"))
     End Sub
 
     <Fact>
@@ -134,6 +138,8 @@ Public Class ToolsTests
         ' as the preview draws a page.
         sheet.OP2.Checked = True
         sheet.OP4.Checked = True
+        ' A blank margin counts as 0.
+        sheet.TXT3.Text = ""
         Using page As New Bitmap(827, 1169), g = Graphics.FromImage(page)
             GetType(bin_prn).GetMethod("pd_PrintPage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(sheet,
                 {Nothing, New PrintPageEventArgs(g, New Rectangle(100, 100, 627, 969), New Rectangle(0, 0, 827, 1169), Nothing)})
