@@ -41,7 +41,11 @@ Public Class guty2
                 gamen_du = MsgBox("読み込みを中断しますか？", MsgBoxStyle.Information Or MsgBoxStyle.YesNo)
                 If gamen_du = 6 Then
                     G_Uty_end = 2                                                    '中断
-                    ' Shrinking the arrays drops the pictures loaded so far.
+                    ' Shrinking the arrays drops the pictures loaded so far, released first.
+                    im.Dispose()
+                    For b As Long = 1 To a
+                        IGX(b)?.Dispose() : IGX4(b)?.Dispose() : IGX16(b)?.Dispose()
+                    Next
                     ReDim IGX(1) : ReDim IGX4(1) : ReDim IGX16(1)
                     Me.Close()
                     Exit Sub

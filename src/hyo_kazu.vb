@@ -173,8 +173,8 @@ Public Class hyo_kazu
             Me.Left = UserXX
             Me.Top = UserYY
         Else
-            Me.Left = (Gam_W - UserSzXX) / 2
-            Me.Top = (Gam_H - UserSzYY) / 2
+            Me.Left = (Gam_W - Me.Width) / 2
+            Me.Top = (Gam_H - Me.Height) / 2
         End If
 
 

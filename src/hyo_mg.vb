@@ -101,11 +101,14 @@ Public Class hyo_mg
             If ii < 0 Or ii > 19 Then Exit Sub
             If e.Button = MouseButtons.Left Then
                 xx = 1 * 20 * (Pagenm - 1) + ii + 1
+                ' An empty slot past the last draw is not a winner.
+                If xx > MAXNM Then Exit Sub
                 If PDone(xx) = False Then
                     flg = WinnerSet(xx, True)
                     PDone(xx) = True
                     ' A cleared image marks the draw as a winner, and PPhyo keeps it cleared while
                     ' PDone is set.
+                    PIC1(ii).Image?.Dispose()
                     PIC1(ii).Image = Nothing
                 ElseIf PDone(xx) = True Then
                     rr = MsgBox("解除しますか？", MsgBoxStyle.Information Or MsgBoxStyle.YesNo, "当選者の解除確認")
@@ -189,8 +192,8 @@ Public Class hyo_mg
             Me.Left = UserXX
             Me.Top = UserYY
         Else
-            Me.Left = (Gam_W - UserSzXX) / 2
-            Me.Top = (Gam_H - UserSzYY) / 2
+            Me.Left = (Gam_W - Me.Width) / 2
+            Me.Top = (Gam_H - Me.Height) / 2
         End If
 
 
@@ -323,6 +326,8 @@ Public Class hyo_mg
             Dim ix As Integer
             ix = i + 20 * (Pagenm - 1)
             ' A draw past MAXNM, or one whose Predat is -1, gets no image and no coloured frame.
+            ' The picture of the page shown before is released with its file, once replaced.
+            Dim PreImg As Image = PIC1(i - 1).Image
             If ix <= MAXNM And Predat(ix) <> -1 Then
                 PIC1(i - 1).Image = New Bitmap(Gname(Predat(ix)))
                 ' The frame colour comes from K_COL, indexed by the Jundat value for that draw.
@@ -335,6 +340,7 @@ Public Class hyo_mg
             If PDone(ix) = True Then
                 PIC1(i - 1).Image = Nothing
             End If
+            PreImg?.Dispose()
         Next
         If GSCMsg = True Then
             LB2.Text = " [BackSpace]:機能説明"

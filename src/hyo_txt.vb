@@ -172,8 +172,8 @@ Public Class hyo_txt
             Me.Left = UserXX
             Me.Top = UserYY
         Else
-            Me.Left = (Gam_W - UserSzXX) / 2
-            Me.Top = (Gam_H - UserSzYY) / 2
+            Me.Left = (Gam_W - Me.Width) / 2
+            Me.Top = (Gam_H - Me.Height) / 2
         End If
 
 

@@ -329,6 +329,10 @@ Public Class main1
         Me.LBY.ForeColor = ColorTranslator.FromWin32(GSC1)
         Me.LBZ.ForeColor = ColorTranslator.FromWin32(GSC1)
         If MsHyo = True And IcnUse = True Then Me.Cursor = New Cursor(My.Application.Info.DirectoryPath & "\go.ico")
+        ' The idle background (slot 12) comes back in place of the rolling one (slot 13).
+        If BkGamUse = True Then
+            If AtaUse(12) = 1 Then Me.BackgroundImage = BKIGX(12) Else Me.BackgroundImage = Nothing
+        End If
 
         '------------------------------------------------------------------------------------------
         If GSCtry = True Then
@@ -405,8 +409,8 @@ Public Class main1
         If UserItch = True Then
             Me.Left = UserXX : Me.Top = UserYY
         Else
-            Me.Left = (Gam_W - UserSzXX) / 2
-            Me.Top = (Gam_H - UserSzYY) / 2
+            Me.Left = (Gam_W - Me.Width) / 2
+            Me.Top = (Gam_H - Me.Height) / 2
         End If
 
         ' Guards against dividing by a width of 0 or 1.
@@ -569,7 +573,9 @@ Error01:
         Timer1.Enabled = False
         Timer3.Enabled = False
         DispTM.Enabled = False
-
+        ' A draw still waiting in its loop (the timers that end it are stopped now) ends
+        ' through FcEnd, as after Escape.
+        FcEnd = True
         Me.Dispose()
     End Sub
 

@@ -92,6 +92,8 @@ Public Class main4
         Timer3.Enabled = False
         Timer4.Enabled = False
         DispTM.Enabled = False
+        ' A draw still waiting in its loop ends through FcEnd, as after Escape.
+        FcEnd = True
         Me.Dispose()
     End Sub
     Private Sub RetryHyo()
@@ -267,17 +269,18 @@ Public Class main4
         ' DataClr open it with the same length.
         FileOpen(FileNum41, sfile, OpenMode.Random, OpenAccess.Default, OpenShare.Default, 20)
 
-        ' This writes one record per box at MAXNM, MAXNM + 1, and so on. MAXNM then moves to the
-        ' last slot written, and Mainroll adds the final 1. For example, MAXNM = 5 and UseCRSUU =
-        ' 4 fill records 5 to 8 and leave MAXNM at 9.
+        ' This writes one record per box at RetryNM, RetryNM + 1, and so on. MAXNM then moves to
+        ' the last slot written, and Mainroll adds the final 1. For example, MAXNM = 5 and
+        ' UseCRSUU = 4 fill records 5 to 8 and leave MAXNM at 9. A retry (RetryNM = MAXNM - 1)
+        ' fills 4 to 7 and, with no final 1, also leaves MAXNM at 8, past the last slot written.
         For CKnum = 0 To UseCRSUU - 1
             Dim rd As data2
             rd.b1 = Seed16(CKnum)
             ' Predat is updated along with the file, so later exclusion checks see these results
             ' without rereading it.
-            Predat(MAXNM + CKnum) = Seed16(CKnum)
+            Predat(RetryNM + CKnum) = Seed16(CKnum)
             rd.d1 = Now()
-            FilePut(FileNum41, rd, MAXNM + CKnum)
+            FilePut(FileNum41, rd, RetryNM + CKnum)
         Next
         MAXNM = MAXNM + (UseCRSUU - 1)
         FileClose(FileNum41)
@@ -320,8 +323,10 @@ E_1:
             If MemoryGam Then
                 PIC1.Image = IGX(RNUM3(pp))
             Else
-                Dim g0 As New Bitmap(Gname(RNUM3(pp)))
-                PIC1.Image = New Bitmap(g0)
+                PIC1.Image?.Dispose()
+                Using g0 As New Bitmap(Gname(RNUM3(pp)))
+                    PIC1.Image = New Bitmap(g0)
+                End Using
             End If
 
             If FlNameHyo = 2 Then
@@ -388,13 +393,15 @@ CHKCRG2:
 
             End If
 CHKCRG3: 'OK
+            If Not MemoryGam Then PIC1.Image?.Dispose()
             PIC1.Image = Nothing
             SeedDat = USER_NUM
             If (MemoryGam) Then
                 PIC1.Image = IGX(USER_NUM)
             Else
-                Dim g0 As New Bitmap(Gname(USER_NUM))
-                PIC1.Image = New Bitmap(g0)
+                Using g0 As New Bitmap(Gname(USER_NUM))
+                    PIC1.Image = New Bitmap(g0)
+                End Using
             End If
             If FlNameHyo = 2 Then
                 ST_HYO.Text = Gnamehyo(USER_NUM)
@@ -551,13 +558,15 @@ CHKCRG6:
 
         End If
 CHECK_RNUM4:
+        If Not MemoryGam Then PIC1.Image?.Dispose()
         PIC1.Image = Nothing
         SeedDat = USER_NUM
         If (MemoryGam) Then
             PIC1.Image = IGX(USER_NUM)
         Else
-            Dim g0 As New Bitmap(Gname(USER_NUM))
-            PIC1.Image = New Bitmap(g0)
+            Using g0 As New Bitmap(Gname(USER_NUM))
+                PIC1.Image = New Bitmap(g0)
+            End Using
         End If
 
         If FlNameHyo = 2 Then
@@ -611,7 +620,11 @@ FPNNX111:
             GoTo FPNNX113
 
 FPNNX112:
-
+            kkk3 = kkk3 + 1
+            If kkk3 > 1000000 Then
+                FPNNX2 = MsgBox("絞込みできません！" & vbCrLf & "当たり本数を減らしてください！", MsgBoxStyle.Exclamation, "設定エラー")
+                End
+            End If
             USER_NUM = CLng(Int(USENM * Rnd() + 1))
 
             DoEvents()
@@ -625,8 +638,10 @@ FPNNX113:
                 If (MemoryGam) Then
                     PICX(FPNNX1).Image = IGX4(USER_NUM)
                 Else
-                    Dim gg0 As New Bitmap(Gname(USER_NUM))
-                    PICX(FPNNX1).Image = New Bitmap(gg0)
+                    PICX(FPNNX1).Image?.Dispose()
+                    Using gg0 As New Bitmap(Gname(USER_NUM))
+                        PICX(FPNNX1).Image = New Bitmap(gg0)
+                    End Using
                 End If
 
             End If
@@ -636,8 +651,10 @@ FPNNX113:
                 If (MemoryGam) Then
                     PICX(FPNNX1).Image = IGX16(USER_NUM)
                 Else
-                    Dim gg0 As New Bitmap(Gname(USER_NUM))
-                    PICX(FPNNX1).Image = New Bitmap(gg0)
+                    PICX(FPNNX1).Image?.Dispose()
+                    Using gg0 As New Bitmap(Gname(USER_NUM))
+                        PICX(FPNNX1).Image = New Bitmap(gg0)
+                    End Using
                 End If
 
             End If
@@ -672,8 +689,8 @@ FPNNX113:
         Dim ata_fl As String = ""
 
         ' The animation only avoids earlier results and repeats within this frame. The final pick
-        ' in RANDOM_CR25RST also applies BozDat and ExtNum. There is no attempt counter here, so
-        ' at least UseCRSUU unused numbers must exist in 1 .. USENM, or this loop keeps retrying.
+        ' in RANDOM_CR25RST also applies BozDat and ExtNum. After a million tries either one
+        ' reports that too few pictures are left and ends the program, as the single pick does.
         For FPNNX1 = 0 To UseCRSUU - 1
 
             USER_NUM = CLng(Int(USENM * Rnd() + 1))
@@ -695,7 +712,11 @@ FPNNX111:
             GoTo FPNNX113
 
 FPNNX112:
-
+            kkk3 = kkk3 + 1
+            If kkk3 > 1000000 Then
+                FPNNX2 = MsgBox("絞込みできません！" & vbCrLf & "当たり本数を減らしてください！", MsgBoxStyle.Exclamation, "設定エラー")
+                End
+            End If
             USER_NUM = CLng(Int(USENM * Rnd() + 1))
 
             DoEvents()
@@ -709,8 +730,10 @@ FPNNX113:
                 If (MemoryGam) Then
                     PICX(FPNNX1).Image = IGX4(USER_NUM)
                 Else
-                    Dim gg0 As New Bitmap(Gname(USER_NUM))
-                    PICX(FPNNX1).Image = New Bitmap(gg0)
+                    PICX(FPNNX1).Image?.Dispose()
+                    Using gg0 As New Bitmap(Gname(USER_NUM))
+                        PICX(FPNNX1).Image = New Bitmap(gg0)
+                    End Using
                 End If
 
             End If
@@ -720,8 +743,10 @@ FPNNX113:
                 If (MemoryGam) Then
                     PICX(FPNNX1).Image = IGX16(USER_NUM)
                 Else
-                    Dim gg0 As New Bitmap(Gname(USER_NUM))
-                    PICX(FPNNX1).Image = New Bitmap(gg0)
+                    PICX(FPNNX1).Image?.Dispose()
+                    Using gg0 As New Bitmap(Gname(USER_NUM))
+                        PICX(FPNNX1).Image = New Bitmap(gg0)
+                    End Using
                 End If
 
             End If
@@ -929,9 +954,8 @@ FPNNX113:
             If StpSyu = 2 Then
                 PIC1.Visible = True
                 If FlNameHyo = 2 Then
-                    ST_HYO.Text = Gnamehyo(RNUM3(0))
+                    ST_HYO.Text = Gnamehyo(SeedDat)
                 End If
-                SeedDat = RNUM3(0)
             End If
 
             DoEvents()
@@ -1414,8 +1438,8 @@ GAMEN_SET_E16:
             Me.Left = UserXX
             Me.Top = UserYY
         Else
-            Me.Left = CInt((Gam_W - UserSzXX) / 2)
-            Me.Top = CInt((Gam_H - UserSzYY) / 2)
+            Me.Left = CInt((Gam_W - Me.Width) / 2)
+            Me.Top = CInt((Gam_H - Me.Height) / 2)
         End If
         MyBase.BackColor = ColorTranslator.FromWin32(GSC2)
         Dim Gvariable As Integer = Int(Me.Height / 15)

@@ -71,6 +71,8 @@ Public Class main5
         Timer3.Enabled = False
         Timer4.Enabled = False
         DispTM.Enabled = False
+        ' A draw still waiting in its loop ends through FcEnd, as after Escape.
+        FcEnd = True
         Me.Dispose()
     End Sub
     Private Sub RetryHyo()
@@ -1077,8 +1079,8 @@ GAMEN_SET_E16:
             Me.Left = UserXX
             Me.Top = UserYY
         Else
-            Me.Left = CInt((Gam_W - UserSzXX) / 2)
-            Me.Top = CInt((Gam_H - UserSzYY) / 2)
+            Me.Left = CInt((Gam_W - Me.Width) / 2)
+            Me.Top = CInt((Gam_H - Me.Height) / 2)
         End If
         MyBase.BackColor = ColorTranslator.FromWin32(GSC2)
         TxtColor(GSC1)

@@ -70,7 +70,7 @@ Public Class ImageDrawTests
         menu.Show()
         Ui.Pump()
         Dim flashed = False
-        Dim shown As Image = Nothing, name As String = Nothing
+        Dim shown As Image = Nothing, name As String = Nothing, rolled As New List(Of Image)
         ' ゲーム > プレイ shows main4 modally: a timer draws once on it and closes it.
         Using driver As New Timer With {.Interval = 300}
             AddHandler driver.Tick, Sub()
@@ -80,6 +80,7 @@ Public Class ImageDrawTests
                                         Draw(m, Sub()
                                                     flashed = flashed Or (m.Timer1.Enabled And m.Timer2.Enabled)
                                                     shown = m.PIC1.Image
+                                                    If shown IsNot Nothing AndAlso Not rolled.Contains(shown) Then rolled.Add(shown)
                                                     name = m.ST_HYO.Text
                                                 End Sub)
                                         m.Close()
@@ -96,6 +97,9 @@ Public Class ImageDrawTests
         Assert.StartsWith("img", name)
         Assert.Equal(Gnamehyo(Predat(1)), name)
         Assert.True(flashed)
+        ' Each picture read from its file for the roll is released once the next one replaces it.
+        Assert.NotEmpty(rolled)
+        Assert.All(rolled.Where(Function(i) i IsNot shown), Sub(i) Assert.Throws(Of ArgumentException)(Function() i.Width))
     End Sub
 
     <Fact>
@@ -143,5 +147,72 @@ Public Class ImageDrawTests
         For i = 1 To 10
             Assert.NotNull(IGX(i))
         Next
+    End Sub
+
+    <Fact>
+    Public Sub ReachKeepsTheCandidateThatPassesTheExclusions()
+        SetUp(1, 2)
+        ' Every draw takes the three-picture reach; only img10 is not excluded.
+        ReachNo = 13
+        Kakatpritu = 0
+        ReachT3 = 2
+        TINT1 = 20
+        HyoHow = True
+        ExtNumSuu = 9
+        For i = 1 To 9
+            ExtNum(i) = i
+        Next
+        DataSet()
+        Dim m As New main4()
+        m.Show()
+        Ui.Pump()
+        Draw(m)
+        m.Close()
+        Assert.Equal(10L, Predat(1))
+    End Sub
+
+    <Fact>
+    Public Sub RetryOfAFourPictureDrawRefillsItsLastSlotAndKeepsTheCount()
+        SetUp(1, 8)
+        ' 2等 is drawn four pictures at a time.
+        L_DIS(1) = 4
+        DataSet()
+        DataRead()
+        Dim m As New main4()
+        m.Show()
+        Ui.Pump()
+        Draw(m)
+        ' z: the next draw starts again from slot 4, the last one drawn.
+        Raise(m, New KeyEventArgs(Keys.Z))
+        Draw(m)
+        m.Close()
+        Assert.Equal(8L, DataGetNM())
+        Assert.Equal(7, Enumerable.Range(1, 7).Select(Function(i) Predat(i)).Distinct().Count())
+    End Sub
+
+    <Fact>
+    Public Sub ResultsMarkAWinnerButNoSlotPastTheLastDraw()
+        SetUp(1, 2)
+        DataPutNM(4, 1)
+        DataPutNM(7, 2)
+        Dim menu As New bmenu()
+        menu.Show()
+        Ui.Pump()
+        WinnerCK = True
+        Dim left As New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)
+        Dim marked As Image = New Bitmap(1, 1)
+        OnScreen(Of hyo_mg)(AddressOf menu.MN002.PerformClick,
+                 Sub(f)
+                     Dim pic = Function(n As String) f.Controls.OfType(Of PictureBox)().First(Function(p) p.Name = n)
+                     Raise(pic("PIC1"), left)
+                     marked = pic("PIC1").Image
+                     ' The sixth slot is empty: the last draw is the second.
+                     Raise(pic("PIC5"), left)
+                 End Sub)
+        menu.Close()
+        Assert.Null(marked)
+        Assert.Equal(3L, DataGetNM())
+        Assert.True(PDone(2))
+        Assert.False(PDone(1) Or PDone(6))
     End Sub
 End Class

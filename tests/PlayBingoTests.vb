@@ -51,6 +51,37 @@ Public Class PlayBingoTests
     End Sub
 
     <Fact>
+    Public Sub FullWidthScreenStartsAtTheLeftAndClosingItDuringARollEndsTheDraw()
+        NewBingoGame({})
+        ' 位置とサイズ: size 全画面 (the user size 800x600 unused), place centred.
+        UserSize = False : UserSzXX = 800 : UserSzYY = 600
+        UserItch = False
+        DataSet()
+        Dim f As New main1()
+        f.Show()
+        Ui.Pump()
+        Assert.Equal(New Point(0, 0), f.Location)
+        ' The window's close button while the roll runs: the start press returns.
+        Dim closedAt As Date, hung = False
+        Using closer As New Timer With {.Interval = 300}
+            AddHandler closer.Tick, Sub()
+                                        If Not f.IsDisposed Then
+                                            f.Close()
+                                            closedAt = Now
+                                        ElseIf Now > closedAt.AddSeconds(3) Then
+                                            ' Still in the draw: end it as Escape would, so the run goes on.
+                                            hung = True
+                                            FcEnd = True
+                                        End If
+                                    End Sub
+            closer.Start()
+            f.AllControl_MouseDown(f, Click)
+        End Using
+        Assert.True(f.IsDisposed)
+        Assert.False(hung)
+    End Sub
+
+    <Fact>
     Public Sub ContinuousModeSetInStopDialogDrawsToTheEndWithoutHolding()
         NewBingoGame(Enumerable.Range(1, 72))
         Dim r As New bbb_rch()
