@@ -533,11 +533,15 @@ Module bbinmain
         Exit Sub
 E1:
         ' On a write error the defaults replace all settings, and KanKyouInit writes them back
-        ' through DataSet.
+        ' through DataSet. If that write fails too, the defaults stay in memory only.
         r1 = MsgBox("データが不正です！(DATAWRITE)" & vbCrLf & Err.Description, MsgBoxStyle.Critical, "設定登録")
         FileClose(f1)
+        Static Modosi As Boolean
+        If Modosi Then Exit Sub
+        Modosi = True
         r1 = MsgBox("環境設定データを初期設定に戻します。", MsgBoxStyle.Exclamation, "びびんご")
         KanKyouInit()
+        Modosi = False
     End Sub
     Public Sub DataRead()
         Dim r1 As Short
@@ -1029,8 +1033,10 @@ E1:
         NO = 0
         F2 = 0
         XdataR = 0
+        Try
         Do Until parse.EndOfData
             srline = parse.ReadFields()
+            Ninum(NO + 1) = 0
             ' Only the first five fields of a row are stored; extra columns are ignored. Rows are
             ' stored from index 1. A non-numeric third field fails on conversion to Ninum, and
             ' with no handler here the error goes to the caller.
@@ -1058,8 +1064,10 @@ E1:
                 Exit Do
             End If
         Loop
+        Finally
+            parse.Close()
+        End Try
         LCOUNT = NO    '外部データカウンター
-        parse.Close()
         ' The draw range K_TC1..K_TC2 becomes 1 to the row count, so every loaded row can be
         ' drawn.
         K_THON = LCOUNT
@@ -1081,6 +1089,7 @@ E1:
         ' rows. NiATS(t, 1..20) holds at most 20 rows per tier; further rows for a full tier are
         ' counted in NiniSousuu but not placed.
         For NO = 1 To 100
+            If NO > LCOUNT Then Exit For
             sc3 = Ninum(NO)
             If 1 <= sc3 And sc3 <= 12 Then
                 NiniSousuu = NiniSousuu + 1
@@ -1138,6 +1147,7 @@ E1:
 
         FileClose(f1)
         FileOpen(f1, RcsvFl, OpenMode.Input, OpenAccess.Default, OpenShare.Default, -1)
+        Try
         Do While Not EOF(f1)
             If F5 = 1 Then
                 Input(f1, s1)
@@ -1194,7 +1204,9 @@ E1:
             ' Lets the window repaint and respond while a large file loads.
             System.Windows.Forms.Application.DoEvents()
         Loop
-        FileClose(f1)
+        Finally
+            FileClose(f1)
+        End Try
         K_THON = NO
         K_TC1 = 1
         K_TC2 = K_THON
@@ -1212,6 +1224,8 @@ E1:
         NiniSousuu = 0
         ' Same fixed-tier scan as in XdataR, limited to rows 1 to 100.
         For NA = 1 To 100
+            ' Only rows read with a third field (F5 of 3 or more) carry a tier number.
+            If F5 < 3 Or NA > NO Then Exit For
             sc3 = Ninum(NA)
             If 1 <= sc3 And sc3 <= 12 Then
                 NiniSousuu = NiniSousuu + 1
@@ -1302,10 +1316,10 @@ E1:
             False, System.Text.Encoding.GetEncoding(1200))
         i = FreeFile()
         FileClose(i)
-        FileOpen(i, RcsvFl, OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
+        FileOpen(i, RcsvFl, OpenMode.Append, OpenAccess.Default, OpenShare.Default, -1)
         For c = 1 To LCOUNT
 
-            If (Lstr1(1) <> "") Or (Lstr2(c) <> "") Then
+            If (Lstr1(c) <> "") Or (Lstr2(c) <> "") Then
                 sw.Write(Lstr1(c))
                 sw.Write(",")
                 sw.Write(Lstr2(c))
@@ -1315,11 +1329,15 @@ E1:
             End If
         Next
         sw.Close()
+        FileClose(i)
         z = MsgBox("変換しました！" & vbCrLf & txtFilePath & "を作成しました。", MsgBoxStyle.Information, "データ変換")
         Return Sno
 ' Any error in reading or writing shows one message and returns Sno, which is 0 if the failure
 ' came before counting finished.
 E1:
+        If sr IsNot Nothing Then sr.Close()
+        If sw IsNot Nothing Then sw.Close()
+        If i > 0 Then FileClose(i)
         z = MsgBox("変換エラー！", MsgBoxStyle.Critical, "ファイルエラー")
         Return Sno
     End Function

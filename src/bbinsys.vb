@@ -3,7 +3,7 @@ Module bbinsys
     Public Lstr1(30000) As String
     Public Lstr2(30000) As String
     ' 【システム関連】
-    Public Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Public Declare Function timeGetTime Lib "winmm.dll" () As UInteger
     Public nStart As Long
     Public nEnd As Long
     Public FcEnd As Boolean

@@ -132,6 +132,7 @@ DATAPUT_Error:
             FileClose(FNo)
         Catch exx As Exception
             MsgBox(exx.Message, MsgBoxStyle.Critical, "当選確認登録エラー")
+            errFC = True
             FileClose(FNo)
         End Try
         Return errFC

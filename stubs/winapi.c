@@ -38,9 +38,9 @@ int ShowCursor(int show)
     return cursor_count;
 }
 
-long long timeGetTime(void)
+unsigned int timeGetTime(void)
 {
     struct timespec t;
     clock_gettime(CLOCK_MONOTONIC, &t);
-    return (long long)t.tv_sec * 1000 + t.tv_nsec / 1000000;
+    return (unsigned int)((long long)t.tv_sec * 1000 + t.tv_nsec / 1000000);
 }

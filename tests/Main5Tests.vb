@@ -98,6 +98,21 @@ Public Class Main5Tests
         Assert.Equal(4, DataGetNM())
         Assert.Equal({1L, 3L}, {Predat(1), Predat(2)}.OrderBy(Function(x) x).ToArray())
         Assert.Equal(2, Predat(3))
+        ' A later file without the tier column keeps no fixed row of this one.
+        File.WriteAllText(RcsvFl, "a,b" & vbCrLf & "c,d" & vbCrLf & "e,f" & vbCrLf, Encoding.Unicode)
+        XdataR(1, 2)
+        Assert.Equal(0, NiniSousuu)
+    End Sub
+
+    <Fact>
+    Public Sub InstagramConversionWritesItsOwnFileAndLeavesTheDataFile()
+        Prepare(3, New UTF8Encoding(False), {1})
+        Dim before = File.ReadAllText(RcsvFl)
+        Dim insta = Path.Combine(AppDir, "insta.txt")
+        File.WriteAllText(insta, String.Join(vbCrLf, {"フォロワー", "x", "user1", "名前1", "フォロワー", "x", "user2", "名前2"}), Encoding.Unicode)
+        Assert.Equal(1L, DataReadInstagram(1, insta))
+        Assert.Equal(before, File.ReadAllText(RcsvFl))
+        Assert.Equal("user1,名前1" & vbCrLf & "user2,名前2", File.ReadAllText(Path.Combine(AppDir, "instagram.csv")))
     End Sub
 
     <Fact>

@@ -65,5 +65,21 @@ Public Class StartTests
         Assert.Contains(Ui.Messages, Function(m) m.Contains("データが不正です"))
         Assert.Equal(2, TyuSyu)
         Assert.Equal(9999, K_TB2)
+        ' A settings file that cannot be written: one try with the defaults, which stay in memory.
+        File.Delete(bindat)
+        Directory.CreateDirectory(bindat)
+        Using unblock As New Timer With {.Interval = 50}
+            ' Should the defaults be written again and again, the folder goes after a few tries.
+            AddHandler unblock.Tick, Sub()
+                                         If Ui.Messages.Count > 6 AndAlso Directory.Exists(bindat) Then Directory.Delete(bindat)
+                                     End Sub
+            unblock.Start()
+            Ui.Answering()
+            HyoInt = 7
+            DataSet()
+        End Using
+        If Directory.Exists(bindat) Then Directory.Delete(bindat)
+        Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("DATAWRITE")).Count())
+        Assert.Equal(15, HyoInt)
     End Sub
 End Class
