@@ -142,8 +142,8 @@ sekt:
         On Error GoTo sekt
         Dim MSTOUT As Short
         MSTOUT = MsgBox("設定を登録しますか？", MsgBoxStyle.Information Or MsgBoxStyle.YesNo, "確認")
-        ' 6 is the Yes result, so No or closing the box saves nothing.
-        If MSTOUT <> 6 Then
+        ' Only Yes saves; No or closing the box saves nothing.
+        If MSTOUT <> vbYes Then
             Exit Sub
         End If
 

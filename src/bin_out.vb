@@ -229,8 +229,8 @@ W_Err:
 
         Dim ANS As Short
         ANS = MsgBox(Syu + "の抽選結果をＣＳＶに出力します。" + Chr(13) + Chr(10) + "実行しますか？", MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "確認")
-        ' 6 is the Yes result of MsgBox. Any other answer cancels without saving the path.
-        If ANS <> 6 Then Exit Sub
+        ' Any answer but Yes cancels without saving the path.
+        If ANS <> vbYes Then Exit Sub
 
         Select Case TyuSyu
             'ビンゴ

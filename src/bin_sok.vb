@@ -47,8 +47,8 @@ Public Class bin_sok
         ' Any error below shows its description and leaves the dialog open.
         On Error GoTo L0
         RCD = MsgBox("次回の起動時に環境設定を出荷時に戻します。" & vbCrLf & "よろしいですか？", vbInformation + vbYesNo, "確認")
-        ' 6 is Yes. Game files are reset only while a game is in progress.
-        If (RCD = 6) Then
+        ' Game files are reset only while a game is in progress.
+        If (RCD = vbYes) Then
             If bbinmain.Doplay Then
                 Call bbinmain.FileInit()
                 Call bbinmain.FileInit_BOZ()

@@ -39,8 +39,8 @@ Public Class Guty
             LB1.Text = "読込画像数(背景) " & Str(GAZU_KAZU) & " / " & Int(GAZU_KAZU * K_BT / 1000000) & "MB"
             If ReadBrk = True Then                                                  '中断処理
                 gamen_du = MsgBox("読み込みを中断しますか？", MsgBoxStyle.Information Or MsgBoxStyle.YesNo, "確認")
-                ' 6 is Yes; G_Uty_end 2 means cancelled, 1 means finished.
-                If gamen_du = 6 Then
+                ' G_Uty_end 2 means cancelled, 1 means finished.
+                If gamen_du = vbYes Then
                     G_Uty_end = 2                                                    '中断
                     im.Dispose()
                     Me.Close()

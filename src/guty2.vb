@@ -39,7 +39,7 @@ Public Class guty2
 
             If ReadBrk = True Then                                                  '中断処理
                 gamen_du = MsgBox("読み込みを中断しますか？", MsgBoxStyle.Information Or MsgBoxStyle.YesNo)
-                If gamen_du = 6 Then
+                If gamen_du = vbYes Then
                     G_Uty_end = 2                                                    '中断
                     ' Shrinking the arrays drops the pictures loaded so far, released first.
                     im.Dispose()

@@ -198,8 +198,7 @@ Public Class main1
                 rst5 = MsgBox("残り本数がありません。" + vbCrLf _
                             + "終了後にデータをクリアしてください。" + vbCrLf _
                             + "終了しますか？", MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "終了")
-                ' 6 is the Yes answer.
-                If rst5 = 6 Then Me.Close()
+                If rst5 = vbYes Then Me.Close()
                 Exit Do
             End If
 
