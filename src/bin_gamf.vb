@@ -6,7 +6,7 @@ Public Class bin_gamf
 
         objdialog.Description = "下記から希望のプログラムのフォルダを選択して下さい。"
 
-        ''FolderDescriptionプロパティにダイアログボックスの説明
+        ''Descriptionプロパティにダイアログボックスの説明
         If (objdialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             TXT1.Text = objdialog.SelectedPath
         End If

@@ -4,8 +4,8 @@ Public Class bin_init
     Private PlayName As String
 
     Private Sub CmdClr1_Click(sender As Object, e As System.EventArgs) Handles CmdClr1.Click
-        ' Any error in either FileInit call jumps to Err1, so Doplay stays as it was and the form
-        ' stays open.
+        ' FileInit and FileInit_BOZ show their own errors; an error after them jumps to Err1, so
+        ' Doplay stays as it was and the form stays open.
         On Error GoTo Err1
         bbinmain.FileInit()            '初期化処理
         bbinmain.FileInit_BOZ()

@@ -83,7 +83,7 @@ Public Class hyo_mg
         PPhyo()
 
         ' This handler goes on every child control, including the picture boxes, so a click on an
-        ' image also reaches PIC1_MouseDown.
+        ' image reaches AllControl_MouseDown as well as PIC1_MouseDown.
         SetAll_Click(Me)
 
     End Sub
@@ -208,7 +208,7 @@ Public Class hyo_mg
             ' at left offset 4.
             PIC1(i).Width = Me.Width / 5 - 8
             PIC1(i).Height = Me.Height / 5 - 8
-            Select Case ImgHyoFlg    '1:zoom  2:strech  3:center
+            Select Case ImgHyoFlg    '1:zoom  2:strech  0:center
                 Case 1
                     PIC1(i).SizeMode = PictureBoxSizeMode.Zoom
                 Case 2
