@@ -20,7 +20,7 @@ Public Class bbb_exmov
   Dim CIK As Integer
   Dim cnt5 As Integer
 
-  Private Sub bbB_exmov_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+  Private Sub bbb_exmov_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
     Me.Dispose()
   End Sub
 
@@ -306,12 +306,10 @@ ERR_Ren:
       cnt5 = 0
     End If
 
-    Dim S4 As Integer
-    S4 = cnt5
     ' The three-choice stop uses colour pairs 0 to 2 and Timer5 uses 3 to 5; cnt5 is shared, so
     ' the cycle carries on from where the other test left it.
-    LB1.ForeColor = System.Drawing.ColorTranslator.FromWin32(Fck1(S4))
-    LB1.BackColor = System.Drawing.ColorTranslator.FromWin32(Bck1(S4))
+    LB1.ForeColor = System.Drawing.ColorTranslator.FromWin32(Fck1(cnt5))
+    LB1.BackColor = System.Drawing.ColorTranslator.FromWin32(Bck1(cnt5))
 
 
   End Sub
@@ -326,10 +324,8 @@ ERR_Ren:
       cnt5 = 0
     End If
 
-    Dim S4 As Integer
-    S4 = cnt5
-    LB1.ForeColor = System.Drawing.ColorTranslator.FromWin32(Fck1(3 + S4))
-    LB1.BackColor = System.Drawing.ColorTranslator.FromWin32(Bck1(3 + S4))
+    LB1.ForeColor = System.Drawing.ColorTranslator.FromWin32(Fck1(3 + cnt5))
+    LB1.BackColor = System.Drawing.ColorTranslator.FromWin32(Bck1(3 + cnt5))
 
 
   End Sub

@@ -119,10 +119,10 @@ ErrorHandler:
 
     Private Sub CmdVol_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdVol.Click
         Dim retOLE As Object
-        Dim pgName1 As String
-        Dim pgName2 As String
-        Dim pgName3 As String
-        Dim pgName4 As String
+        Dim msg1 As String
+        Dim msg2 As String
+        Dim msg3 As String
+        Dim msg4 As String
         Dim ret As Long
         On Error GoTo ErrorHandler
         ' Any failure to start the program named by VolSndNam lands in the handler, which tells
@@ -130,11 +130,11 @@ ErrorHandler:
         retOLE = Shell(bbinmain.VolSndNam, AppWinStyle.NormalFocus)
         Exit Sub
 ErrorHandler:
-        pgName1 = "ﾎﾞﾘｭｰﾑの設定ができません！"
-        pgName2 = "ｺﾝﾄﾛｰﾙﾊﾟﾈﾙのｻｳﾝﾄﾞ、ｵｰﾃﾞｨｵﾃﾞﾊﾞｲｽで"
-        pgName3 = "ｼｽﾃﾑの音量を調節するで"
-        pgName4 = "詳細設定で調節してください。"
-        ret = MsgBox(pgName1 & vbNewLine & pgName2 & vbNewLine & pgName3 & vbNewLine & pgName4, MsgBoxStyle.Exclamation, "ボリューム設定")
+        msg1 = "ﾎﾞﾘｭｰﾑの設定ができません！"
+        msg2 = "ｺﾝﾄﾛｰﾙﾊﾟﾈﾙのｻｳﾝﾄﾞ、ｵｰﾃﾞｨｵﾃﾞﾊﾞｲｽで"
+        msg3 = "ｼｽﾃﾑの音量を調節するで"
+        msg4 = "詳細設定で調節してください。"
+        ret = MsgBox(msg1 & vbNewLine & msg2 & vbNewLine & msg3 & vbNewLine & msg4, MsgBoxStyle.Exclamation, "ボリューム設定")
     End Sub
 
     Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click

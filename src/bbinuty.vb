@@ -286,18 +286,17 @@ GNAMEPUT_Error:
     End Function
     Public Function ColChg(ByVal N1 As Long, ByVal N2 As Long) As Long
         Dim CR1 As Long, CG1 As Long, CB1 As Long, CR2 As Long, CG2 As Long, CB2 As Long
-        Dim CI1 As Long, CI2 As Long, CI3 As Long
         'sky COLOR @
-        CI1 = N1 And &HFF&
+        CR1 = N1 And &HFF&
         CG1 = (N1 And &HFF00&) \ &H100&
         CB1 = (N1 And &HFF0000) \ &H10000
         'sun COLOR @
-        CI2 = N2 And &HFF&
+        CR2 = N2 And &HFF&
         CG2 = (N2 And &HFF00&) \ &H100&
         CB2 = (N2 And &HFF0000) \ &H10000
-        CI3 = CI2 + Int((CI1 - CI2) / 4)
+        CR2 = CR2 + Int((CR1 - CR2) / 4)
         CG2 = CG2 + Int((CG1 - CG2) / 4)
         CB2 = CB2 + Int((CB1 - CB2) / 4)
-        Return RGB(CI3, CG2, CB2)
+        Return RGB(CR2, CG2, CB2)
     End Function
 End Module

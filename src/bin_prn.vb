@@ -241,7 +241,7 @@ L0:
     Private Sub pd_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         Dim Posy As Integer
 
-        Dim MY As Integer
+        Dim posx1 As Integer
         Dim mx As Object
 
         Dim STY As Integer
@@ -318,8 +318,8 @@ L0:
             TXTSIZE = e.Graphics.MeasureString(TXT1.Text, FP)
 
             Dim SX1 As Integer
-            sizew = TXTSIZE.Width
-            SX1 = marginX + Int((0.7 * physicalW - sizew) / 2)
+            SizeW = TXTSIZE.Width
+            SX1 = marginX + Int((0.7 * physicalW - SizeW) / 2)
             e.Graphics.DrawString(TXT1.Text, FP, Brushes.Black, SX1, marginY)
 
             e.Graphics.DrawLine(Pens.Black, STX, STP, ENP2, STP)
@@ -343,24 +343,24 @@ L0:
 
             posy1 = STY + Int(H1 / 4)
             For mx = 0 To 4
-                MY = STX + (sizew1 * mx) + Int(sizew1 / 6)
+                posx1 = STX + (sizew1 * mx) + Int(sizew1 / 6)
                 ' Right-aligns every number to two characters, so 7 prints as " 7" and lines up
                 ' under 42. Values never exceed 75.
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx), "##"), 2), FP, Brushes.Black, MY, posy1)
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx), "##"), 2), FP, Brushes.Black, posx1, posy1)
 
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 5), "##"), 2), FP, Brushes.Black, MY, posy1 + H1)
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 5), "##"), 2), FP, Brushes.Black, posx1, posy1 + H1)
 
                 ' With the centre-free sheet, index 12 is still filled but is printed as "FR"
                 ' instead.
                 If mx = 2 And OP1.Checked = True Then
-                    e.Graphics.DrawString("FR ", FP, Brushes.Black, MY, posy1 + (2 * H1))
+                    e.Graphics.DrawString("FR ", FP, Brushes.Black, posx1, posy1 + (2 * H1))
                 Else
-                    e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 10), "##"), 2), FP, Brushes.Black, MY, posy1 + (2 * H1))
+                    e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 10), "##"), 2), FP, Brushes.Black, posx1, posy1 + (2 * H1))
                 End If
 
 
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 15), "##"), 2), FP, Brushes.Black, MY, posy1 + (3 * H1))
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 20), "##"), 2), FP, Brushes.Black, MY, posy1 + (4 * H1))
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 15), "##"), 2), FP, Brushes.Black, posx1, posy1 + (3 * H1))
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 20), "##"), 2), FP, Brushes.Black, posx1, posy1 + (4 * H1))
             Next mx
             FP.Dispose()
         End If
@@ -401,8 +401,8 @@ L0:
             TXTSIZE = e.Graphics.MeasureString(TXT1.Text, FP)
 
             Dim SX1 As Integer
-            sizew = TXTSIZE.Width
-            SX1 = marginX + Int((0.7 * physicalW - sizew) / 2)
+            SizeW = TXTSIZE.Width
+            SX1 = marginX + Int((0.7 * physicalW - SizeW) / 2)
             e.Graphics.DrawString(TXT1.Text, FP, Brushes.Black, SX1, marginY)
 
             e.Graphics.DrawLine(Pens.Black, STX, STP, ENP2, STP)
@@ -424,20 +424,20 @@ L0:
 
             posy1 = STY + Int(H1 / 4)
             For mx = 0 To 4
-                MY = STX + (sizew1 * mx) + Int(sizew1 / 8)
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx), "##"), 2), FP, Brushes.Black, MY, posy1)
+                posx1 = STX + (sizew1 * mx) + Int(sizew1 / 8)
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx), "##"), 2), FP, Brushes.Black, posx1, posy1)
 
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 5), "##"), 2), FP, Brushes.Black, MY, posy1 + H1)
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 5), "##"), 2), FP, Brushes.Black, posx1, posy1 + H1)
 
                 If mx = 2 And OP1.Checked = True Then
-                    e.Graphics.DrawString("FR ", FP, Brushes.Black, MY, posy1 + (2 * H1))
+                    e.Graphics.DrawString("FR ", FP, Brushes.Black, posx1, posy1 + (2 * H1))
                 Else
-                    e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 10), "##"), 2), FP, Brushes.Black, MY, posy1 + (2 * H1))
+                    e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 10), "##"), 2), FP, Brushes.Black, posx1, posy1 + (2 * H1))
                 End If
 
 
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 15), "##"), 2), FP, Brushes.Black, MY, posy1 + (3 * H1))
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 20), "##"), 2), FP, Brushes.Black, MY, posy1 + (4 * H1))
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 15), "##"), 2), FP, Brushes.Black, posx1, posy1 + (3 * H1))
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 20), "##"), 2), FP, Brushes.Black, posx1, posy1 + (4 * H1))
             Next mx
 
 
@@ -462,8 +462,8 @@ L0:
 
             TXTSIZE = e.Graphics.MeasureString(TXT1.Text, FP)
 
-            sizew = TXTSIZE.Width
-            SX1 = marginX + Int((0.7 * physicalW - sizew) / 2)
+            SizeW = TXTSIZE.Width
+            SX1 = marginX + Int((0.7 * physicalW - SizeW) / 2)
             e.Graphics.DrawString(TXT1.Text, FP, Brushes.Black, SX1, marginY + SY2)
 
             e.Graphics.DrawLine(Pens.Black, STX, STP, ENP2, STP)
@@ -485,20 +485,20 @@ L0:
 
             posy1 = STY + Int(H1 / 4)
             For mx = 0 To 4
-                MY = STX + (sizew1 * mx) + Int(sizew1 / 8)
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx), "##"), 2), FP, Brushes.Black, MY, posy1)
+                posx1 = STX + (sizew1 * mx) + Int(sizew1 / 8)
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx), "##"), 2), FP, Brushes.Black, posx1, posy1)
 
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 5), "##"), 2), FP, Brushes.Black, MY, posy1 + H1)
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 5), "##"), 2), FP, Brushes.Black, posx1, posy1 + H1)
 
                 If mx = 2 And OP1.Checked = True Then
-                    e.Graphics.DrawString("FR ", FP, Brushes.Black, MY, posy1 + (2 * H1))
+                    e.Graphics.DrawString("FR ", FP, Brushes.Black, posx1, posy1 + (2 * H1))
                 Else
-                    e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 10), "##"), 2), FP, Brushes.Black, MY, posy1 + (2 * H1))
+                    e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 10), "##"), 2), FP, Brushes.Black, posx1, posy1 + (2 * H1))
                 End If
 
 
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 15), "##"), 2), FP, Brushes.Black, MY, posy1 + (3 * H1))
-                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 20), "##"), 2), FP, Brushes.Black, MY, posy1 + (4 * H1))
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 15), "##"), 2), FP, Brushes.Black, posx1, posy1 + (3 * H1))
+                e.Graphics.DrawString(XString.Right("  " & Format(PPDAT(mx + 20), "##"), 2), FP, Brushes.Black, posx1, posy1 + (4 * H1))
             Next mx
             FP.Dispose()
         End If

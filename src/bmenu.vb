@@ -553,7 +553,7 @@ EEE:
         IdFrm.ShowDialog()
     End Sub
 
-    Private Sub NM214_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN214.Click
+    Private Sub MN214_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MN214.Click
         Dim ColGamFrm As New bbb_colgam
         ColGamFrm.ShowDialog()
         ColGamFrm.Dispose()

@@ -4,11 +4,11 @@ Public Class set_f3
     ''' Disposes the form on every close, so values on this form do not carry over to the next
     ''' opening.
     ''' </summary>
-    Private Sub bin_snd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub set_f3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
 
-    Private Sub bin_snd_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub set_f3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Call DataRead()
         TXT1.Text = RcsvFl

@@ -135,7 +135,7 @@ Public Class set_g3
         End If
     End Sub
 
-    Private Sub サイズTMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles サイズTPM.Click
+    Private Sub サイズTPM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles サイズTPM.Click
         Dim BiF As Integer
 
         If SnoLB = 1 Then
