@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports BBINGO7
 
 ''' <summary>The external-data results screen hyo_txt (ゲーム > 当り表示 for draw type 3).</summary>
@@ -51,8 +50,7 @@ Public Class HyoTxtTests
                            Next
                            label = f.LB1.Text
                            ' With WinnerCK a left click on a cell marks the draw as a winner.
-                           GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).
-                               Invoke(f.Controls("LBN1"), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                           Raise(f.Controls("LBN1"), New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                            marked = f.Controls("LBN1").Text
                        End Sub)
         ' The menu reloaded the CSV before opening the screen.

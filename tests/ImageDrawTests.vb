@@ -90,8 +90,7 @@ Public Class ImageDrawTests
         End Using
         menu.Close()
         Assert.DoesNotContain(Ui.Messages, Function(s) s.Contains("データが不正です"))
-        Dim drawn = DataGetNM()
-        Assert.Equal(2L, drawn)
+        Assert.Equal(2L, DataGetNM())
         Assert.InRange(Predat(1), 1L, 10L)
         Assert.NotNull(shown)
         Assert.StartsWith("img", name)

@@ -25,8 +25,8 @@ Public Module Ui
     Private Sub Poll_Tick(sender As Object, e As EventArgs) Handles Poll.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" Then
-                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                Messages.Add(f.Text & ": " & CStr(text?.GetValue(f)))
+                Dim textField = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(f.Text & ": " & CStr(textField?.GetValue(f)))
                 f.DialogResult = Answer
                 f.Close()
             End If
