@@ -13,8 +13,8 @@ Public Class set_fx
 
         ' Entries start at index 1; when LCOUNT is zero the list stays empty.
         For i = 1 To LCOUNT
-            ' Str adds a leading space, and Right keeps the last five characters, so 7 becomes "
-            ' 7" and the numbers line up right-aligned.
+            ' Str adds a leading space, and Right keeps the last five characters, so 7 becomes
+            ' "    7" and the numbers line up right-aligned.
             i2 = XString.Right("     " + Str(i), 5)
             If RcsvRetu = 1 Then
                 Me.LIST1.Items.Add(i2 + "  " + Oname1(i))
