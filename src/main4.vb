@@ -77,8 +77,8 @@ Public Class main4
     Dim NowNO As Integer
     Dim FrmProEnd As Boolean
     Dim AtaFLname25 As String
-    Dim H5 As Integer
-    Dim w5 As Integer
+    Dim ima_w As Integer
+    Dim ima_h As Integer
 
     Private Sub main4_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         SndSTP()
@@ -314,8 +314,8 @@ E_1:
         Dim USER_NUM As Long
         Dim FPNNX1 As Integer
         Dim FPNNX2 As Integer
-        H5 = Int(GamSize * Me.Width / 100)
-        w5 = Int(GamSize * Me.Height / 100)
+        ima_w = Int(GamSize * Me.Width / 100)
+        ima_h = Int(GamSize * Me.Height / 100)
         ' In reach mode the first three pictures drawn after StpChs3 was set become RNUM3(0..2).
         ' From the fourth tick on, one of those three is picked at random each tick.
         If (StpChs3) And (ChsCnt >= 3) Then
@@ -425,8 +425,8 @@ CHKCRG3: 'OK
         Dim USER_NUM As Long
         Dim FPNNX1 As Integer
         Dim FPNNX2 As Integer
-        H5 = Int(GamSize * Me.Width / 100)
-        w5 = Int(GamSize * Me.Height / 100)
+        ima_w = Int(GamSize * Me.Width / 100)
+        ima_h = Int(GamSize * Me.Height / 100)
 
         Dim kkk3 As Long = 0
         Dim j As Short = 0
@@ -583,8 +583,8 @@ CHECK_RNUM4:
         Dim FPNNX1 As Integer
         Dim FPNNX2 As Integer
         Dim X22(49) As Long
-        H5 = Int(GamSize * Me.Width / 100)
-        w5 = Int(GamSize * Me.Height / 100)
+        ima_w = Int(GamSize * Me.Width / 100)
+        ima_h = Int(GamSize * Me.Height / 100)
 
 
         Dim kkk3 As Long = 0
@@ -660,7 +660,7 @@ FPNNX113:
             End If
 
             ' Seed16 keeps the results for DataPutNM25, one per box in box order.
-            Seed16(CInt(FPNNX1)) = USER_NUM
+            Seed16(FPNNX1) = USER_NUM
             If FPNNX1 = 0 Then
                 ata_fl = Gnamehyo(USER_NUM)
             Else
@@ -680,8 +680,8 @@ FPNNX113:
         Dim FPNNX1 As Short
         Dim FPNNX2 As Integer
         Dim X22(15) As Long
-        H5 = Int(GamSize * Me.Width / 100)
-        w5 = Int(GamSize * Me.Height / 100)
+        ima_w = Int(GamSize * Me.Width / 100)
+        ima_h = Int(GamSize * Me.Height / 100)
 
 
         Dim kkk3 As Long = 0
@@ -1442,12 +1442,12 @@ GAMEN_SET_E16:
             Me.Top = CInt((Gam_H - Me.Height) / 2)
         End If
         MyBase.BackColor = ColorTranslator.FromWin32(GSC2)
-        Dim Gvariable As Integer = Int(Me.Height / 15)
+        Dim FontSz As Integer = Int(Me.Height / 15)
         If GSCtry Then
             LBY.AutoSize = True
             LBY.Text = Format(MAXNM, "#") & "回目"
             LBY.ForeColor = ColorTranslator.FromWin32(GSC1)
-            LBY.Font = New System.Drawing.Font("ＭＳ ゴシック", Gvariable, FontStyle.Regular)
+            LBY.Font = New System.Drawing.Font("ＭＳ ゴシック", FontSz, FontStyle.Regular)
             LBY.Left = Me.Width - LBY.Width - 2
             LBY.Top = Me.Height - LBY.Height
         Else
@@ -1457,7 +1457,7 @@ GAMEN_SET_E16:
             ST_HYO.Visible = True
             ST_HYO.Text = StartST & "＊＊＊"
             ST_HYO.ForeColor = ColorTranslator.FromWin32(GSC1)
-            ST_HYO.Font = New System.Drawing.Font("ＭＳ ゴシック", Gvariable, FontStyle.Regular)
+            ST_HYO.Font = New System.Drawing.Font("ＭＳ ゴシック", FontSz, FontStyle.Regular)
             ST_HYO.Left = 10
             ST_HYO.Top = 0
             ST_HYO.Text = StartST & K_NAM(Jundat(MAXNM))
@@ -1465,10 +1465,10 @@ GAMEN_SET_E16:
             ST_HYO.Visible = False
         End If
         '   下部説明文字
-        Gvariable = Int(Me.Height / 50)
+        FontSz = Int(Me.Height / 50)
         If GSCMsg Then
             LBZ.AutoSize = True
-            LBZ.Font = New System.Drawing.Font("ＭＳ ゴシック", Gvariable, FontStyle.Regular)
+            LBZ.Font = New System.Drawing.Font("ＭＳ ゴシック", FontSz, FontStyle.Regular)
             LBZ.Text = " [BackSpace]:機能説明"
 
             LBZ.ForeColor = ColorTranslator.FromWin32(GSC1)
@@ -1477,23 +1477,23 @@ GAMEN_SET_E16:
         Else
             LBZ.Visible = False
         End If
-        Gvariable = Int(Me.Height / 12)
+        FontSz = Int(Me.Height / 12)
         If TestVer Then
             Trymsg.Visible = True
-            Trymsg.Font = New System.Drawing.Font("ＭＳ ゴシック", Gvariable, FontStyle.Regular)
+            Trymsg.Font = New System.Drawing.Font("ＭＳ ゴシック", FontSz, FontStyle.Regular)
             Trymsg.Top = Me.Height / 2 - Trymsg.Height - 100
             Trymsg.Left = (Me.Width - Trymsg.Width) / 2
             Tstmsg.Visible = True
-            Tstmsg.Font = New System.Drawing.Font("ＭＳ ゴシック", Gvariable, FontStyle.Regular)
+            Tstmsg.Font = New System.Drawing.Font("ＭＳ ゴシック", FontSz, FontStyle.Regular)
             Tstmsg.Top = Me.Height / 2 + 100
             Tstmsg.Left = (Me.Width - Tstmsg.Width) / 2
         Else
             Trymsg.Visible = False
             Tstmsg.Visible = False
         End If
-        Gvariable = Int(Me.Height / 15)
+        FontSz = Int(Me.Height / 15)
         LBR55.AutoSize = True
-        LBR55.Font = New System.Drawing.Font("ＭＳ ゴシック", Gvariable, FontStyle.Regular)
+        LBR55.Font = New System.Drawing.Font("ＭＳ ゴシック", FontSz, FontStyle.Regular)
         LBR55.Left = Me.Width - LBR55.Width
         LBR55.Top = 10
         LBR55.ForeColor = ColorTranslator.FromWin32(GSC1)
